@@ -1,0 +1,4 @@
+Partial Class FormMenuUtama
+    Inherits System.Windows.Forms.Form
+
+End Class

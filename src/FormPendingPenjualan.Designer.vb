@@ -1,0 +1,101 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class FormPendingPenjualan
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FormPendingPenjualan))
+        Me.lblinput = New System.Windows.Forms.Label()
+        Me.ListView1 = New System.Windows.Forms.ListView()
+        Me.ListView2 = New System.Windows.Forms.ListView()
+        Me.lvlistpending = New System.Windows.Forms.ListView()
+        Me.SuspendLayout()
+        '
+        'lblinput
+        '
+        Me.lblinput.AutoSize = True
+        Me.lblinput.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblinput.ForeColor = System.Drawing.Color.DimGray
+        Me.lblinput.Location = New System.Drawing.Point(23, 20)
+        Me.lblinput.Name = "lblinput"
+        Me.lblinput.Size = New System.Drawing.Size(178, 22)
+        Me.lblinput.TabIndex = 97
+        Me.lblinput.Text = "DAFTAR PENDING"
+        Me.lblinput.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'ListView1
+        '
+        Me.ListView1.BackColor = System.Drawing.Color.Black
+        Me.ListView1.HideSelection = False
+        Me.ListView1.Location = New System.Drawing.Point(13, 13)
+        Me.ListView1.Name = "ListView1"
+        Me.ListView1.Size = New System.Drawing.Size(260, 1)
+        Me.ListView1.TabIndex = 95
+        Me.ListView1.UseCompatibleStateImageBehavior = False
+        '
+        'ListView2
+        '
+        Me.ListView2.BackColor = System.Drawing.Color.MidnightBlue
+        Me.ListView2.HideSelection = False
+        Me.ListView2.Location = New System.Drawing.Point(13, 47)
+        Me.ListView2.Name = "ListView2"
+        Me.ListView2.Size = New System.Drawing.Size(260, 3)
+        Me.ListView2.TabIndex = 96
+        Me.ListView2.UseCompatibleStateImageBehavior = False
+        '
+        'lvlistpending
+        '
+        Me.lvlistpending.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lvlistpending.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lvlistpending.FullRowSelect = True
+        Me.lvlistpending.HideSelection = False
+        Me.lvlistpending.Location = New System.Drawing.Point(12, 56)
+        Me.lvlistpending.Name = "lvlistpending"
+        Me.lvlistpending.Size = New System.Drawing.Size(262, 202)
+        Me.lvlistpending.TabIndex = 94
+        Me.lvlistpending.UseCompatibleStateImageBehavior = False
+        Me.lvlistpending.View = System.Windows.Forms.View.Details
+        '
+        'FormPendingPenjualan
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(286, 271)
+        Me.Controls.Add(Me.lblinput)
+        Me.Controls.Add(Me.ListView1)
+        Me.Controls.Add(Me.ListView2)
+        Me.Controls.Add(Me.lvlistpending)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "FormPendingPenjualan"
+        Me.ShowIcon = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents lblinput As Label
+    Friend WithEvents ListView1 As ListView
+    Friend WithEvents ListView2 As ListView
+    Friend WithEvents lvlistpending As ListView
+End Class
