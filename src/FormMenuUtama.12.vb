@@ -256,60 +256,67 @@ Partial Public Class FormMenuUtama
         If cmbnoorder.Text = "" Then
             MessageBox.Show("Silahkan pilih No Order terlebih dahulu", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
-            Dim DT As New DataTable
-            Dim DT2 As New DataTable
-            Dim noorder As String = cmbnoorder.Text
-            Using conn As New SQLiteConnection(Koneksi.LokasiDB)
-                conn.Open()
-                ' Only the selected order's non-pending rows go on the receipt. An order whose
-                ' rows are all PENDING prints an empty receipt.
-                Dim CommandText As String = "Select * from Tb_Penjualan WHERE NoOrder = @noorder AND Status NOT IN ('PENDING')"
-                Using cmd = New SQLiteCommand(CommandText, conn)
-                    cmd.Parameters.AddWithValue("@noorder", noorder)
-                    Using da As New SQLiteDataAdapter(cmd)
-                        da.Fill(DT)
-                    End Using
+            TampilStrukBelanja(RVLapStrukBelanja, cmbnoorder.Text)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Shows the receipt of one order in the given viewer: the Struk Belanja report tab and
+    ''' FormStrukBelanja after a payment both use it.
+    ''' </summary>
+    Sub TampilStrukBelanja(RVLapStrukBelanja As Microsoft.Reporting.WinForms.ReportViewer, noorder As String)
+        Dim DT As New DataTable
+        Dim DT2 As New DataTable
+        Using conn As New SQLiteConnection(Koneksi.LokasiDB)
+            conn.Open()
+            ' Only the selected order's non-pending rows go on the receipt. An order whose
+            ' rows are all PENDING prints an empty receipt.
+            Dim CommandText As String = "Select * from Tb_Penjualan WHERE NoOrder = @noorder AND Status NOT IN ('PENDING')"
+            Using cmd = New SQLiteCommand(CommandText, conn)
+                cmd.Parameters.AddWithValue("@noorder", noorder)
+                Using da As New SQLiteDataAdapter(cmd)
+                    da.Fill(DT)
                 End Using
-
-                ' Every row of Tb_Profil is handed to the receipt's profile dataset.
-                Dim CommandText2 As String = "Select * from Tb_Profil"
-                Using cmd2 = New SQLiteCommand(CommandText2, conn)
-                    Using da2 As New SQLiteDataAdapter(cmd2)
-                        da2.Fill(DT2)
-                    End Using
-                End Using
-
-                ' The receipt page grows with the item count. PaperSize takes hundredths of an
-                ' inch, so the width of 230 is 2.3 inches and the height is 15 per row plus 380.
-                ' For example, 10 rows give 530, which is 5.3 inches.
-                Dim jmlbaris As Integer
-                Dim baris, tinggi, panjang As Integer
-                Dim lebar As Double
-                ' With no matching non-pending rows, the count is 0 and the page stays at the base
-                ' height of 380.
-                jmlbaris = DT.Rows.Count
-                baris = 15
-                tinggi = 380
-                panjang = (baris * jmlbaris) + tinggi
-                lebar = 230
-                With RVLapStrukBelanja
-                    ' The margins are set to zero so the whole custom width is used for printing.
-                    .SetPageSettings(New System.Drawing.Printing.PageSettings With {.PaperSize = New System.Drawing.Printing.PaperSize("Custom", CInt(lebar), panjang), .Margins = New System.Drawing.Printing.Margins(0, 0, 0, 0)})
-                End With
-
-                With RVLapStrukBelanja.LocalReport
-                    .DataSources.Clear()
-                    .ReportPath = "C:\Program Files\Pos Ralnofen\report\LaporanStrukBelanja.rdlc"
-                    .DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DataSet_Penjualan", DT))
-                    .DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DataSet_Profil", DT2))
-                End With
             End Using
 
-            RVLapStrukBelanja.SetDisplayMode(Microsoft.Reporting.WinForms.DisplayMode.PrintLayout)
-            RVLapStrukBelanja.ZoomMode = Microsoft.Reporting.WinForms.ZoomMode.Percent
-            RVLapStrukBelanja.ZoomPercent = 100
-            RVLapStrukBelanja.RefreshReport()
-        End If
+            ' Every row of Tb_Profil is handed to the receipt's profile dataset.
+            Dim CommandText2 As String = "Select * from Tb_Profil"
+            Using cmd2 = New SQLiteCommand(CommandText2, conn)
+                Using da2 As New SQLiteDataAdapter(cmd2)
+                    da2.Fill(DT2)
+                End Using
+            End Using
+
+            ' The receipt page grows with the item count. PaperSize takes hundredths of an
+            ' inch, so the width of 230 is 2.3 inches and the height is 15 per row plus 380.
+            ' For example, 10 rows give 530, which is 5.3 inches.
+            Dim jmlbaris As Integer
+            Dim baris, tinggi, panjang As Integer
+            Dim lebar As Double
+            ' With no matching non-pending rows, the count is 0 and the page stays at the base
+            ' height of 380.
+            jmlbaris = DT.Rows.Count
+            baris = 15
+            tinggi = 380
+            panjang = (baris * jmlbaris) + tinggi
+            lebar = 230
+            With RVLapStrukBelanja
+                ' The margins are set to zero so the whole custom width is used for printing.
+                .SetPageSettings(New System.Drawing.Printing.PageSettings With {.PaperSize = New System.Drawing.Printing.PaperSize("Custom", CInt(lebar), panjang), .Margins = New System.Drawing.Printing.Margins(0, 0, 0, 0)})
+            End With
+
+            With RVLapStrukBelanja.LocalReport
+                .DataSources.Clear()
+                .ReportPath = "C:\Program Files\Pos Ralnofen\report\LaporanStrukBelanja.rdlc"
+                .DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DataSet_Penjualan", DT))
+                .DataSources.Add(New Microsoft.Reporting.WinForms.ReportDataSource("DataSet_Profil", DT2))
+            End With
+        End Using
+
+        RVLapStrukBelanja.SetDisplayMode(Microsoft.Reporting.WinForms.DisplayMode.PrintLayout)
+        RVLapStrukBelanja.ZoomMode = Microsoft.Reporting.WinForms.ZoomMode.Percent
+        RVLapStrukBelanja.ZoomPercent = 100
+        RVLapStrukBelanja.RefreshReport()
     End Sub
 
     Private Sub Cmdprintpenjcustomer_Click(sender As Object, e As EventArgs) Handles cmdprintpenjcustomer.Click
@@ -604,6 +611,11 @@ Partial Public Class FormMenuUtama
         UpdateTabelJenis()
         UpdateTabelSupplier()
         UpdateTabelCustomer()
+    End Sub
+
+    Sub KondisiAwalPengaturanRestore()
+        txtfilebackup.Text = ""
+        txtfilerestore.Text = ""
     End Sub
 
 End Class

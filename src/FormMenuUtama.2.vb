@@ -27,7 +27,7 @@ Partial Public Class FormMenuUtama
         STLabel4.Text = ""
         STLabel6.Text = ""
     End Sub
-    Private Sub FormMenuUtama_Load(sender As Object, e As EventArgs)
+    Private Sub FormMenuUtama_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Call Terkunci()
         ' In a .NET custom format, "/" is the culture's date separator, so the shown separator can
         ' differ from a slash.

@@ -1,0 +1,51 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FormStrukBelanja
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.RVStrukBelanja = New Microsoft.Reporting.WinForms.ReportViewer()
+        Me.SuspendLayout()
+        '
+        'RVStrukBelanja
+        '
+        Me.RVStrukBelanja.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.RVStrukBelanja.Location = New System.Drawing.Point(0, 0)
+        Me.RVStrukBelanja.Name = "RVStrukBelanja"
+        Me.RVStrukBelanja.ServerReport.BearerToken = Nothing
+        Me.RVStrukBelanja.Size = New System.Drawing.Size(384, 561)
+        Me.RVStrukBelanja.TabIndex = 0
+        '
+        'FormStrukBelanja
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(384, 561)
+        Me.Controls.Add(Me.RVStrukBelanja)
+        Me.Name = "FormStrukBelanja"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Struk Belanja"
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents RVStrukBelanja As Microsoft.Reporting.WinForms.ReportViewer
+End Class
