@@ -643,6 +643,30 @@ Partial Public Class DataLaporan
             End Get
         End Property
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StokMasukColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStokMasuk
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StokKeluarColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStokKeluar
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property IdTransaksiColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIdTransaksi
+            End Get
+        End Property
+        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Event Tb_MutasiItemRowChanging As Tb_MutasiItemRowChangeEventHandler
         
@@ -654,6 +678,94 @@ Partial Public Class DataLaporan
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Event Tb_MutasiItemRowDeleted As Tb_MutasiItemRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnTanggal = MyBase.Columns("Tanggal")
+            Me.columnKodeItem = MyBase.Columns("KodeItem")
+            Me.columnNamaItem = MyBase.Columns("NamaItem")
+            Me.columnSupplier = MyBase.Columns("Supplier")
+            Me.columnJenis = MyBase.Columns("Jenis")
+            Me.columnSatuan = MyBase.Columns("Satuan")
+            Me.columnStokAwal = MyBase.Columns("StokAwal")
+            Me.columnStokMasuk = MyBase.Columns("StokMasuk")
+            Me.columnStokKeluar = MyBase.Columns("StokKeluar")
+            Me.columnIdTransaksi = MyBase.Columns("IdTransaksi")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnTanggal = New Global.System.Data.DataColumn("Tanggal", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTanggal)
+            Me.columnKodeItem = New Global.System.Data.DataColumn("KodeItem", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKodeItem)
+            Me.columnNamaItem = New Global.System.Data.DataColumn("NamaItem", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNamaItem)
+            Me.columnSupplier = New Global.System.Data.DataColumn("Supplier", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSupplier)
+            Me.columnJenis = New Global.System.Data.DataColumn("Jenis", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnJenis)
+            Me.columnSatuan = New Global.System.Data.DataColumn("Satuan", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSatuan)
+            Me.columnStokAwal = New Global.System.Data.DataColumn("StokAwal", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStokAwal)
+            Me.columnStokMasuk = New Global.System.Data.DataColumn("StokMasuk", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStokMasuk)
+            Me.columnStokKeluar = New Global.System.Data.DataColumn("StokKeluar", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStokKeluar)
+            Me.columnIdTransaksi = New Global.System.Data.DataColumn("IdTransaksi", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIdTransaksi)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Tb_MutasiItemRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Tb_MutasiItemRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.Tb_MutasiItemRowChangedEvent) Is Nothing) Then
+                RaiseEvent Tb_MutasiItemRowChanged(Me, New Tb_MutasiItemRowChangeEvent(CType(e.Row,Tb_MutasiItemRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.Tb_MutasiItemRowChangingEvent) Is Nothing) Then
+                RaiseEvent Tb_MutasiItemRowChanging(Me, New Tb_MutasiItemRowChangeEvent(CType(e.Row,Tb_MutasiItemRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.Tb_MutasiItemRowDeletedEvent) Is Nothing) Then
+                RaiseEvent Tb_MutasiItemRowDeleted(Me, New Tb_MutasiItemRowChangeEvent(CType(e.Row,Tb_MutasiItemRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.Tb_MutasiItemRowDeletingEvent) Is Nothing) Then
+                RaiseEvent Tb_MutasiItemRowDeleting(Me, New Tb_MutasiItemRowChangeEvent(CType(e.Row,Tb_MutasiItemRow), e.Action))
+            End If
+        End Sub
         
     End Class
     
