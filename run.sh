@@ -5,6 +5,12 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 display() { [ -n "${DISPLAY:-}" ] || echo "xvfb-run -a"; }
+# Printing goes to the CUPS PDF printer (see README): cupsd runs and its cups-pdf queue is the default.
+printer() {
+  lpstat -d 2>/dev/null | grep -q 'destination: PDF' && return
+  lpstat -r 2>/dev/null | grep -q 'scheduler is running' || cupsd
+  lpadmin -p PDF -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd -E && lpadmin -d PDF
+}
 case "${1:-start}" in
   start)
     dotnet build src/POS.vbproj -nologo -v q
@@ -15,12 +21,14 @@ case "${1:-start}" in
     for f in ../src/report/*.rdlc; do
       [ -f "$f" ] && cp "$f" "C:\\Program Files\\Pos Ralnofen\\report\\${f##*/}"
     done
+    printer || true
     exec $(display) mono ../src/bin/Debug/POS.exe
     ;;
   test)
     dotnet build tests/Tests.vbproj -nologo -v q
     cd tests/bin/Debug
     runner=$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48)
+    printer || true
     set +e
     timeout 3600 $(display) mono "$runner/xunit.console.exe" Tests.dll -noshadow "${@:2}" | tee test-output.txt
     set -e

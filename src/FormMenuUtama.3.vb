@@ -334,11 +334,11 @@ Partial Public Class FormMenuUtama
                 Using Conn As New SQLiteConnection(LokasiDB)
                     Conn.Open()
 
-                    ' This matches IdTransaksi alone, so every movement row with this id is
-                    ' removed, whatever its KodeItem. The lookup on click matched both KodeItem
-                    ' and IdTransaksi.
-                    Dim Query As String = "DELETE FROM Tb_MutasiItem WHERE IdTransaksi = @IdTransaksi"
+                    ' This matches KodeItem and IdTransaksi, as the lookup on click does, so only
+                    ' the clicked item's row of this transaction is removed.
+                    Dim Query As String = "DELETE FROM Tb_MutasiItem WHERE KodeItem = @kodeitem AND IdTransaksi = @IdTransaksi"
                     Using Cmd As New SQLiteCommand(Query, Conn)
+                        Cmd.Parameters.AddWithValue("@kodeitem", txtkodeitem.Text)
                         Cmd.Parameters.AddWithValue("@IdTransaksi", txtidtransaksi.Text)
                         Cmd.ExecuteNonQuery()
                     End Using
