@@ -51,7 +51,6 @@ Public Class FormListPO
                         FormMenuUtama.txtsupplierpo.Text = reader!Supplier.ToString
                         FormMenuUtama.lblalamatpo.Text = reader!Alamat.ToString
                         FormMenuUtama.lblnohppo.Text = reader!NoHP.ToString
-                        FormMenuUtama.txtdppo.Text = reader!UangMuka.ToString
                         FormMenuUtama.txtketeranganpo.Text = reader!Keterangan.ToString
                         FormMenuUtama.DateTimeJatuhTempoPO.Value = Convert.ToDateTime(reader.Item("JatuhTempo"))
                         FormMenuUtama.cmbstatuspo.Text = reader!Status.ToString
@@ -68,6 +67,8 @@ Public Class FormListPO
                                 End While
                             End Using
                         End Using
+                        ' UangMuka is a per-line share; the order's down payment is share times lines.
+                        FormMenuUtama.txtdppo.Text = reader!UangMuka * FormMenuUtama.tabelitempo.Rows.Count
 
                         ' Only Harga and Jumlah stay editable, so RumusSubTotalPO can recompute
                         ' from them.

@@ -59,7 +59,8 @@ Partial Public Class FormMenuUtama
         Next
     End Sub
 
-    Private Sub Cmbsupplierpo_TextChanged(sender As Object, e As EventArgs) Handles cmbsupplierpo.TextChanged
+    ' Under Mono a DropDownList combo raises only SelectedIndexChanged when an item is picked.
+    Private Sub Cmbsupplierpo_TextChanged(sender As Object, e As EventArgs) Handles cmbsupplierpo.TextChanged, cmbsupplierpo.SelectedIndexChanged
         Konfig()
         Cmd = New SQLiteCommand("Select * from Tb_ListItem where Supplier = @supplier AND KategoriItem NOT IN ('Konsinyasi')", Conn)
         Cmd.Parameters.AddWithValue("@supplier", cmbsupplierpo.Text)
@@ -374,7 +375,7 @@ Partial Public Class FormMenuUtama
                 CmdeditPO.Parameters.AddWithValue("@harga", tabelitempo.Rows(i).Cells(4).Value)
                 CmdeditPO.Parameters.AddWithValue("@jumlah", tabelitempo.Rows(i).Cells(5).Value)
                 CmdeditPO.Parameters.AddWithValue("@satuan", tabelitempo.Rows(i).Cells(6).Value)
-                CmdeditPO.Parameters.AddWithValue("@uangmuka", txtdppo.Text)
+                CmdeditPO.Parameters.AddWithValue("@uangmuka", lbldppo.Text)
                 CmdeditPO.Parameters.AddWithValue("@subtotal", tabelitempo.Rows(i).Cells(7).Value)
                 CmdeditPO.Parameters.AddWithValue("@keterangan", txtketeranganpo.Text)
                 CmdeditPO.Parameters.AddWithValue("@jatuhtempo", DateTimeJatuhTempoPO.Value.ToString("yyyy/MM/dd"))

@@ -94,7 +94,8 @@ Partial Public Class FormMenuUtama
                             Using rdList As SqliteDataReader = cmdList.ExecuteReader()
                                 While rdList.Read()
                                     ' Dipesan comes from the PO's Jumlah. Diterima and SubTotal
-                                    ' start empty for the user to fill in.
+                                    ' start empty for the user to fill in. Diterima is Nothing, not
+                                    ' "": Mono raises CellValueChanged for each value Rows.Add sets.
                                     tabelpenerimaan.Rows.Add(
                                     rdList.Item("KodeItem").ToString(),
                                     rdList.Item("NamaItem").ToString(),
@@ -102,7 +103,7 @@ Partial Public Class FormMenuUtama
                                     rdList.Item("Jenis").ToString(),
                                     rdList.Item("Jumlah").ToString(),
                                     rdList.Item("Harga").ToString(),
-                                    "",
+                                    Nothing,
                                     rdList.Item("Satuan").ToString(),
                                     ""
                                 )
@@ -171,7 +172,7 @@ Partial Public Class FormMenuUtama
         ' The payable total is shown with group separators. lblsubtotal stays unformatted because
         ' the other handlers read it with Val, which stops at the first separator ("1,500" reads
         ' as 1).
-        Lblrupiahreceived.Text = (sumSub - Val(txtdpreceived.Text)).ToString("N0")
+        Lblrupiahreceived.Text = (sumSub - If(rbpersenreceived.Checked, sumSub * Val(txtdiskonreceived.Text) / 100, Val(txtdiskonreceived.Text)) - Val(txtdpreceived.Text)).ToString("N0")
         lblsubtotal.Text = sumSub.ToString()
     End Sub
 
@@ -211,17 +212,17 @@ Partial Public Class FormMenuUtama
     End Sub
 
     Private Sub Txtdpreceived_TextChanged(sender As Object, e As EventArgs) Handles txtdpreceived.TextChanged
-        Lblrupiahreceived.Text = (Val(lblsubtotal.Text) - Val(txtdiskonreceived.Text) - Val(txtdpreceived.Text)).ToString("N0")
+        Lblrupiahreceived.Text = (Val(lblsubtotal.Text) - If(rbpersenreceived.Checked, Val(lblsubtotal.Text) * Val(txtdiskonreceived.Text) / 100, Val(txtdiskonreceived.Text)) - Val(txtdpreceived.Text)).ToString("N0")
         lbluangmuka.Text = Val(txtdpreceived.Text) / Val(lblitemreceived.Text)
     End Sub
 
     Private Sub Rbrupiahreceived_CheckedChanged(sender As Object, e As EventArgs) Handles rbrupiahreceived.CheckedChanged
-        Lblrupiahreceived.Text = (Val(lblsubtotal.Text) - Val(txtdiskonreceived.Text)).ToString("N0")
+        Lblrupiahreceived.Text = (Val(lblsubtotal.Text) - Val(txtdiskonreceived.Text) - Val(txtdpreceived.Text)).ToString("N0")
         lbldiskon.Text = Val(txtdiskonreceived.Text) / Val(lblitemreceived.Text)
     End Sub
 
     Private Sub Rbpersenreceived_CheckedChanged(sender As Object, e As EventArgs) Handles rbpersenreceived.CheckedChanged
-        Lblrupiahreceived.Text = (Val(lblsubtotal.Text) - (Val(lblsubtotal.Text) * Val(txtdiskonreceived.Text) / 100)).ToString("N0")
+        Lblrupiahreceived.Text = (Val(lblsubtotal.Text) - (Val(lblsubtotal.Text) * Val(txtdiskonreceived.Text) / 100) - Val(txtdpreceived.Text)).ToString("N0")
         lblpersen.Text = Val(lblsubtotal.Text) * Val(txtdiskonreceived.Text) / 100
         lbldiskon.Text = Val(lblpersen.Text) / Val(lblitemreceived.Text)
     End Sub
@@ -431,8 +432,6 @@ Partial Public Class FormMenuUtama
                     End While
                 End Using
             End Using
-        Else
-            MessageBox.Show("Data belum di pilih!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
     End Sub
 

@@ -138,7 +138,9 @@ Partial Public Class FormMenuUtama
                             Using rdd = cmdd.ExecuteReader()
                                 While rdd.Read
                                     ' Tambahkan baris ke tabel DataGridView
-                                    tabelstokgudang.Rows.Add(rdd.Item("Tanggal").ToString, rdd.Item("NoInvoice").ToString, rdd.Item("KodeItem").ToString, rdd.Item("NamaItem").ToString, rdd.Item("SubTotal").ToString, rdd.Item("Jumlah").ToString, rdd.Item("Satuan").ToString, "", "", "")
+                                    ' JumlahPcs is Nothing, not "": Mono raises CellValueChanged
+                                    ' for each value Rows.Add sets, and "" fails the number check.
+                                    tabelstokgudang.Rows.Add(rdd.Item("Tanggal").ToString, rdd.Item("NoInvoice").ToString, rdd.Item("KodeItem").ToString, rdd.Item("NamaItem").ToString, rdd.Item("SubTotal").ToString, rdd.Item("Jumlah").ToString, rdd.Item("Satuan").ToString, Nothing, "", "")
                                 End While
                             End Using
                         End Using
@@ -318,6 +320,10 @@ Partial Public Class FormMenuUtama
 
         MessageBox.Show("Transaksi telah berhasil disimpan", "Informasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
+        Call KondisiAwalStokGudang()
+    End Sub
+
+    Private Sub Cmdcancelstokgudang_Click(sender As Object, e As EventArgs) Handles cmdcancelstokgudang.Click
         Call KondisiAwalStokGudang()
     End Sub
 
