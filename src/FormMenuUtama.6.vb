@@ -495,7 +495,8 @@ Partial Public Class FormMenuUtama
         Next
     End Sub
 
-    Private Sub Cmbsupplierkonsinyasi_TextChanged(sender As Object, e As EventArgs) Handles cmbsupplierkonsinyasi.TextChanged
+    ' Under Mono a DropDownList combo raises only SelectedIndexChanged when an item is picked.
+    Private Sub Cmbsupplierkonsinyasi_TextChanged(sender As Object, e As EventArgs) Handles cmbsupplierkonsinyasi.TextChanged, cmbsupplierkonsinyasi.SelectedIndexChanged
         Call Konfig()
 
         ' The item list is reloaded on every change of the supplier text, using the same filter as

@@ -327,9 +327,10 @@ Partial Public Class FormMenuUtama
 
     ''' <summary>
     ''' This repeats the query in UpdateListItemReturKonsinyasi, so both must be changed together.
-    ''' Changing the supplier ignores any text already typed in the search box.
+    ''' Changing the supplier ignores any text already typed in the search box. Under Mono a
+    ''' DropDownList combo raises only SelectedIndexChanged when an item is picked.
     ''' </summary>
-    Private Sub Cmbsupplierreturkonsinyasi_TextChanged(sender As Object, e As EventArgs) Handles cmbsupplierreturkonsinyasi.TextChanged
+    Private Sub Cmbsupplierreturkonsinyasi_TextChanged(sender As Object, e As EventArgs) Handles cmbsupplierreturkonsinyasi.TextChanged, cmbsupplierreturkonsinyasi.SelectedIndexChanged
         Konfig()
         Cmd = New Data.SQLite.SQLiteCommand("Select * from Tb_ListItem where Supplier = @supplier AND KategoriItem NOT IN ('Pembelian')", Conn)
         Cmd.Parameters.AddWithValue("@supplier", cmbsupplierreturkonsinyasi.Text)
