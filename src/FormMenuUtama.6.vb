@@ -138,7 +138,9 @@ Partial Public Class FormMenuUtama
                             Using rdd = cmdd.ExecuteReader()
                                 While rdd.Read
                                     ' Tambahkan baris ke tabel DataGridView
-                                    tabelstokgudang.Rows.Add(rdd.Item("Tanggal").ToString, rdd.Item("NoInvoice").ToString, rdd.Item("KodeItem").ToString, rdd.Item("NamaItem").ToString, rdd.Item("SubTotal").ToString, rdd.Item("Jumlah").ToString, rdd.Item("Satuan").ToString, "", "", "")
+                                    ' JumlahPcs is Nothing, not "": Mono raises CellValueChanged
+                                    ' for each value Rows.Add sets, and "" fails the number check.
+                                    tabelstokgudang.Rows.Add(rdd.Item("Tanggal").ToString, rdd.Item("NoInvoice").ToString, rdd.Item("KodeItem").ToString, rdd.Item("NamaItem").ToString, rdd.Item("SubTotal").ToString, rdd.Item("Jumlah").ToString, rdd.Item("Satuan").ToString, Nothing, "", "")
                                 End While
                             End Using
                         End Using
@@ -321,6 +323,10 @@ Partial Public Class FormMenuUtama
         Call KondisiAwalStokGudang()
     End Sub
 
+    Private Sub Cmdcancelstokgudang_Click(sender As Object, e As EventArgs) Handles cmdcancelstokgudang.Click
+        Call KondisiAwalStokGudang()
+    End Sub
+
     ' Konsinyasi Masuk
     Private Sub ToolStripKonsinyasi_Click(sender As Object, e As EventArgs) Handles ToolStripKonsinyasi.Click
 
@@ -489,7 +495,8 @@ Partial Public Class FormMenuUtama
         Next
     End Sub
 
-    Private Sub Cmbsupplierkonsinyasi_TextChanged(sender As Object, e As EventArgs) Handles cmbsupplierkonsinyasi.TextChanged
+    ' Under Mono a DropDownList combo raises only SelectedIndexChanged when an item is picked.
+    Private Sub Cmbsupplierkonsinyasi_TextChanged(sender As Object, e As EventArgs) Handles cmbsupplierkonsinyasi.TextChanged, cmbsupplierkonsinyasi.SelectedIndexChanged
         Call Konfig()
 
         ' The item list is reloaded on every change of the supplier text, using the same filter as

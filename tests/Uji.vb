@@ -4,7 +4,7 @@ Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
 
-' The tests share one database file and the program's default forms: run them one at a time.
+' The tests share one database file and the static state below, so they must not run in parallel.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
