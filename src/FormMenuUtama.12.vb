@@ -17,10 +17,9 @@ Partial Public Class FormMenuUtama
             Dim DT As New DataTable
             Dim DT2 As New DataTable
             Dim nopo As String = cmblapnoporeceived.Text
-            ' The picker's Date becomes text through the implicit VB conversion, and the query
-            ' below matches Tanggal by exact equality, so a row is found only when its stored text
-            ' is identical to this string.
-            Dim tanggal As String = DateTimeLapReceived.Value
+            ' The query below matches Tanggal by exact equality, so the date is formatted as the
+            ' rows are stored (yyyy/MM/dd).
+            Dim tanggal As String = DateTimeLapReceived.Value.ToString("yyyy/MM/dd")
             Using conn As New SQLiteConnection(Koneksi.LokasiDB)
                 conn.Open()
                 Dim CommandText As String = "Select * from Tb_Pembelian WHERE NoPO = @NoPo and Tanggal = @tanggal"
