@@ -4,6 +4,9 @@ Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
 
+' The tests share one database file and the static state below, so they must not run in parallel.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Test helpers. Each test gets a fresh database and the report definitions laid out in the working
 ''' folder under the names the program opens (as the start command lays them out), and runs on its
