@@ -249,6 +249,15 @@ Public Class FormLogin
                 End If
             End If
 
+            ''Untuk Restore
+            If Rd.Item("Restore") = "TRUE" Then
+                FormMenuUtama.cmdpengrestore.Enabled = True
+            Else
+                If Rd.Item("Restore") = "FALSE" Then
+                    FormMenuUtama.cmdpengrestore.Enabled = False
+                End If
+            End If
+
             Exit While
         End While
         Rd.Close()
