@@ -22,7 +22,7 @@ case "${1:-start}" in
     cd tests/bin/Debug
     runner=$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48)
     set +e
-    timeout 3600 $(display) mono "$runner/xunit.console.exe" Tests.dll -noshadow "${@:2}" | tee test-output.txt
+    timeout 3600 $(display) mono "$runner/xunit.console.exe" Tests.exe -noshadow "${@:2}" | tee test-output.txt
     set -e
     summary=$(grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*' test-output.txt || echo "Total: 0, Errors: 1, Failed: 0, Skipped: 0")
     read -r total errors failed skipped <<<"$(echo "$summary" | tr -dc '0-9 ' | tr -s ' ')"

@@ -4,6 +4,9 @@ Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
 
+' The tests share the working folder's database and the program's default forms: one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Test helpers. Each test gets a fresh database and the report definitions laid out in the working
 ''' folder under the names the program opens (as the start command lays them out), and runs on its
@@ -37,8 +40,8 @@ Public Module Uji
         Next
     End Sub
 
-    Public Sub Jalankan(aksi As Action)
-        SiapkanData()
+    Public Sub Jalankan(aksi As Action, Optional dataBaru As Boolean = True)
+        If dataBaru Then SiapkanData()
         Pesan.Clear()
         Jawaban.Clear()
         SaatDialog = Nothing
@@ -108,6 +111,33 @@ Public Module Uji
             End Using
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Entry point of the child process JalankanAnak starts: runs the Shared Sub named
+    ''' "Class.Method" (in Tests) through Jalankan on the working folder's database as it is.
+    ''' Only the program's End exits with 0.
+    ''' </summary>
+    Public Function Main(args As String()) As Integer
+        Dim nama = args(0).Split("."c)
+        Jalankan(Sub() Type.GetType("Tests." & nama(0)).GetMethod(nama(1)).Invoke(Nothing, Nothing), False)
+        Console.WriteLine("Tidak sampai End: " & String.Join(" | ", Pesan))
+        Return 1
+    End Function
+
+    ''' <summary>
+    ''' Runs a path that ends in End in a child mono process of Tests.exe (same working folder and
+    ''' display) and returns its exit code; a child still running after a minute is killed.
+    ''' </summary>
+    Public Function JalankanAnak(nama As String) As Integer
+        Dim info As New Diagnostics.ProcessStartInfo("mono", """" & Assembly.GetExecutingAssembly().Location & """ " & nama) With {.UseShellExecute = False}
+        Using anak = Diagnostics.Process.Start(info)
+            If Not anak.WaitForExit(60000) Then
+                anak.Kill()
+                Throw New TimeoutException(nama & " tidak selesai dalam satu menit")
+            End If
+            Return anak.ExitCode
+        End Using
+    End Function
 
     ''' <summary>Logs in through FormLogin as the program starts it.</summary>
     Public Sub Masuk(Optional username As String = "admin", Optional password As String = "admin")
