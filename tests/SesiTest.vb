@@ -98,4 +98,30 @@ Public Class SesiTest
                 Assert.Equal("0", ConfigurationManager.AppSettings("Activation"))
             End Sub)
     End Sub
+
+    ' The two Anak... paths end in End: JalankanAnak runs them in a child process.
+    Public Shared Sub AnakMasuk()
+        Masuk()
+    End Sub
+
+    Public Shared Sub AnakKeluar()
+        Masuk()
+        Layar.FormMenuUtama.ExitToolStripMenuItem.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub ExitDanLoginKe61MengakhiriProgram()
+        SiapkanData()
+        Assert.Equal(0, JalankanAnak("SesiTest.AnakKeluar"))
+        Assert.Equal(1L, Nilai("SELECT COUNT(*) FROM Tb_LoginHistory"))
+
+        ' 60 logins of admin are on record: the 61st is refused and ends the program
+        Dim salt = Nilai("SELECT Security FROM Tb_Pengguna WHERE UserId = 'USR001'")
+        Dim hash = BCrypt.Net.BCrypt.HashPassword("admin", salt)
+        For i = 2 To 60
+            Perintah("INSERT INTO Tb_LoginHistory VALUES ('" & hash & "', '', '" & salt & "')")
+        Next
+        Assert.Equal(0, JalankanAnak("SesiTest.AnakMasuk"))
+        Assert.Equal(61L, Nilai("SELECT COUNT(*) FROM Tb_LoginHistory"))
+    End Sub
 End Class
