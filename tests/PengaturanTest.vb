@@ -268,4 +268,73 @@ Public Class PengaturanTest
                 Assert.Equal(Lengkap, PesanTerakhir())
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ProfilDisimpanDanTampilLagi()
+        Jalankan(
+            Sub()
+                Masuk()
+                Dim menu = Layar.FormMenuUtama
+                Buka(menu.cmdpengprofil)
+                Assert.True(menu.PanelProfil.Visible)
+                Assert.Equal({"Nama Toko", "Alamat Toko", "-"}, {menu.txtnamaperusahaan.Text, menu.txtalamat.Text, menu.txtnohp.Text})
+                menu.txtnamaperusahaan.Text = "Toko Maju"
+                menu.txtalamat.Text = "Jl. Merdeka 1"
+                menu.txtnohp.Text = "0812"
+                menu.cmdsimpanprofil.PerformClick()
+                Assert.Equal("Data berhasil disimpan", PesanTerakhir())
+                Assert.Equal("Toko Maju|Jl. Merdeka 1|0812", Nilai("SELECT NamaPerusahaan||'|'||Alamat||'|'||NoHP FROM Tb_Profil WHERE IdToko = 'ID001'"))
+
+                Buka(menu.cmdpengumum)
+                menu.txtnamaperusahaan.Text = ""
+                Buka(menu.cmdpengprofil)
+                Assert.Equal({"Toko Maju", "Jl. Merdeka 1", "0812"}, {menu.txtnamaperusahaan.Text, menu.txtalamat.Text, menu.txtnohp.Text})
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UmumMenambahDanMengeditSatuanJenisSupplierCustomer()
+        Jalankan(
+            Sub()
+                Masuk()
+                Dim menu = Layar.FormMenuUtama
+                Buka(menu.cmdpengumum)
+                Assert.True(menu.PanelUmum.Visible)
+                For Each halaman In {(menu.TabPageSatuan, menu.cmdsimpansatuan, menu.txtsatuan, "KodeSatuan||':'||Satuan AS x FROM Tb_Satuan", "ST001:A,ST002:B"),
+                                 (menu.TabPageJenisItem, menu.cmdsimpanjenis, menu.txtjenis, "KodeJenis||':'||Jenis AS x FROM Tb_JenisItem", "J001:A,J002:B"),
+                                 (menu.TabPageSupplier, menu.cmdsimpansupplier, menu.txtnamasupplier, "IdSupplier||':'||NamaSupplier AS x FROM Tb_Supplier", "ID001:A,ID002:B"),
+                                 (menu.TabPageCustomer, menu.cmdsimpancustomer, menu.txtnamacustomer, "IdCustomer||':'||NamaCustomer AS x FROM Tb_Customer", "ID001:A,ID002:B")}
+                    menu.TabUmum.SelectedTab = halaman.Item1
+                    For Each nama In {"A", "B"}
+                        halaman.Item2.PerformClick()
+                        Assert.Equal("Simpan", halaman.Item2.Text)
+                        halaman.Item3.Text = nama
+                        halaman.Item2.PerformClick()
+                        Assert.Equal("Data berhasil ditambahkan", PesanTerakhir())
+                        Assert.Equal("Tambah", halaman.Item2.Text)
+                    Next
+                    Assert.Equal(halaman.Item5, Nilai("SELECT group_concat(x) FROM (SELECT " & halaman.Item4 & " ORDER BY x)"))
+                Next
+
+                ' an edit through the grid's CellClick
+                menu.TabUmum.SelectedTab = menu.TabPageSupplier
+                menu.tabelsupplier.CurrentCell = menu.tabelsupplier.Rows(1).Cells(0)
+                Angkat(menu.tabelsupplier, "OnCellClick", New DataGridViewCellEventArgs(0, 1))
+                Assert.Equal("ID002", menu.txtidsupplier.Text)
+                Assert.Equal("Edit", menu.cmdsimpansupplier.Text)
+                menu.txtnamasupplier.Text = "Sumber Rejeki"
+                menu.txtalamatsupplier.Text = "Pasar Baru"
+                menu.cmdsimpansupplier.PerformClick()
+                Assert.Equal("Data Berhasil Diedit", PesanTerakhir())
+                Assert.Equal("Sumber Rejeki|Pasar Baru", Nilai("SELECT NamaSupplier||'|'||Alamat FROM Tb_Supplier WHERE IdSupplier = 'ID002'"))
+                Assert.Equal("A", Nilai("SELECT NamaSupplier FROM Tb_Supplier WHERE IdSupplier = 'ID001'"))
+
+                ' a save with an empty name is refused
+                menu.TabUmum.SelectedTab = menu.TabPageSatuan
+                menu.cmdsimpansatuan.PerformClick()
+                menu.cmdsimpansatuan.PerformClick()
+                Assert.Equal(Lengkap, PesanTerakhir())
+                Assert.Equal(2L, Nilai("SELECT COUNT(*) FROM Tb_Satuan"))
+            End Sub)
+    End Sub
 End Class
