@@ -43,6 +43,7 @@ Public Class FormCetakBarcode
                 .Items.Add(lvi)
             End With
         Loop
+        Rd.Close()
     End Sub
     Private Sub Txtcari_TextChanged(sender As Object, e As EventArgs) Handles txtcari.TextChanged
         Call Konfig()
@@ -59,6 +60,7 @@ Public Class FormCetakBarcode
                 .Items.Add(lvi)
             End With
         Loop
+        Rd.Close()
     End Sub
 
     Private Sub Lvlistitem_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvlistitem.SelectedIndexChanged
@@ -97,13 +99,16 @@ Public Class FormCetakBarcode
                 lblbarcode.ForeColor = Color.Black
                 lblbarcode.Size = New Size(result.Width, result.Height + 5)
             Else
-                MessageBox.Show("Format barcode tidak valid. Harap masukkan 12 digit.", "Format Salah", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                If inputText.Length >= 12 Then
+                    MessageBox.Show("Format barcode tidak valid. Harap masukkan 12 digit.", "Format Salah", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                End If
                 lblbarcode.Image = Nothing
                 lblbarcode.Text = ""
             End If
         Catch ex As Exception
             ' ZXing rejects a 13-digit code whose check digit does not match the first 12. For a
             ' 12-digit code it calculates the check digit itself.
+            lblbarcode.Image = Nothing
             MessageBox.Show("Digit ke 13 yang anda masukkan salah", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

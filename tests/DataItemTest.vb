@@ -176,7 +176,11 @@ Public Class DataItemTest
                 m.cmdprintbarcode.PerformClick()
                 Dim f = Layar.FormCetakBarcode
                 Assert.Equal({"899100000001", ""}, f.lvlistitem.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+                ' a code still being typed shows no message; a whole one that is no EAN-13 does
+                Dim pesanSebelum = Pesan.Count
                 f.txtbarcode.Text = "12345"
+                Assert.Equal(pesanSebelum, Pesan.Count)
+                f.txtbarcode.Text = "12345678901X"
                 Assert.Equal("Format barcode tidak valid. Harap masukkan 12 digit.", PesanTerakhir())
                 f.cmdpreview.PerformClick()
                 Assert.Equal("Input barcode terlebih dahulu sebelum menampilkan pratinjau.", PesanTerakhir())
@@ -217,6 +221,11 @@ Public Class DataItemTest
                     Threading.Thread.Sleep(200)
                 Next
                 Assert.True(pdf IsNot Nothing, "no PDF from the CUPS PDF printer in " & folder)
+
+                ' a wrong 13th digit drops the barcode shown before, so it cannot be printed
+                f.txtbarcode.Text = "8991000000011"
+                Assert.Equal("Digit ke 13 yang anda masukkan salah", PesanTerakhir())
+                Assert.Null(f.lblbarcode.Image)
             End Sub)
     End Sub
 
