@@ -27,6 +27,7 @@ Public Class FormDaftarSO
             rw.SubItems.Add((Rd!Tanggal).ToString())
             lvlistso.Items.Add(rw)
         Loop
+        Rd.Close()
     End Sub
 
     Private Sub Lvlistso_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvlistso.SelectedIndexChanged
@@ -64,7 +65,7 @@ Public Class FormDaftarSO
                     End If
                 End Using
             End Using
-            ' Closes the shared reader that UpdateListSO leaves open.
+            ' Closes the shared reader again; UpdateListSO has already closed it.
             Rd.Close()
         End If
         Me.Close()
