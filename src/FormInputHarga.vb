@@ -40,7 +40,7 @@ Public Class FormInputHarga
         Rd = Cmd.ExecuteReader()
         Rd.Read()
         ' This probe counts GUDANG rows too, while the fill below excludes them, so the grid can
-        ' end up empty. When nothing matches at all, the previous results stay shown.
+        ' end up empty. When nothing matches at all, the grid is cleared.
         If Rd.HasRows Then
             Konfig()
             Da = New SQLiteDataAdapter("Select Tanggal, NamaItem, HargaBeli from Tb_Pembelian where NamaItem Like @namaitem AND Status NOT IN ('GUDANG')", Conn)
@@ -58,6 +58,8 @@ Public Class FormInputHarga
                 tabelhargabeli.Columns("NamaItem").HeaderText = "Nama Item"
                 tabelhargabeli.Columns("HargaBeli").HeaderText = "Harga Beli"
             End If
+        Else
+            tabelhargabeli.DataSource = Nothing
         End If
         Rd.Close()
     End Sub
@@ -106,7 +108,10 @@ Public Class FormInputHarga
                 ' Every Tb_ListItem row whose NamaItem equals the typed name gets this barcode and
                 ' these prices. The name must match exactly, unlike the partial LIKE search used
                 ' for the history grid.
-                Cmd.ExecuteNonQuery()
+                If Cmd.ExecuteNonQuery() = 0 Then
+                    MessageBox.Show("Nama item tidak ditemukan!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Exit Sub
+                End If
 
                 ' Tidak perlu menutup koneksi secara manual karena menggunakan 'Using'
             End Using

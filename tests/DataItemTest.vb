@@ -159,6 +159,12 @@ Public Class DataItemTest
                 Assert.Equal("*Barcode belum digunakan", f.lblketerangan.Text)
                 f.txthargapokok.Text = "15000"
                 f.txthargajual.Text = "25000"
+                ' a name that matches no item saves nothing and keeps the form open
+                f.txtnamaitem.Text = "Servis"
+                f.cmdsimpanharga.PerformClick()
+                Assert.Equal("Nama item tidak ditemukan!", PesanTerakhir())
+                Assert.True(f.Visible)
+                f.txtnamaitem.Text = "Servis Timbangan"
                 f.cmdsimpanharga.PerformClick()
                 Assert.Equal("Data berhasil ditambahkan", PesanTerakhir())
                 Assert.Equal("899100000002|15000|25000", Nilai("SELECT Barcode || '|' || HargaPokok || '|' || HargaJual FROM Tb_ListItem WHERE KodeItem = 'ID240002'"))
