@@ -214,12 +214,13 @@ Public Class FormInputItem
                                       NamaItem = @namaitem,
                                       Supplier = @supplier,
                                       Jenis = @jenis WHERE KodeItem = @kodeitem"
-                    Dim command As New SQLiteCommand(sqlQuery3, connection)
+                    Using command As New SQLiteCommand(sqlQuery3, connection)
                     command.Parameters.AddWithValue("@namaitem", txtnamaitem.Text)
                     command.Parameters.AddWithValue("@supplier", cmbsupplier.Text)
                     command.Parameters.AddWithValue("@jenis", cmbjenis.Text)
                     command.Parameters.AddWithValue("@kodeitem", txtkodeitem.Text)
                     command.ExecuteNonQuery()
+                    End Using
                 End Using
 
                 Using connection As New SQLiteConnection(LokasiDB)
@@ -250,7 +251,7 @@ Public Class FormInputItem
                                           TipeItem = @tipe,
                                           StatusItem = @statusitem,
                                           KategoriItem = @kategoriitem WHERE KodeItem = @kodeitem"
-                    Dim cmd2 As New SQLiteCommand(sqlQuery4, connection)
+                    Using cmd2 As New SQLiteCommand(sqlQuery4, connection)
                     cmd2.Parameters.AddWithValue("@namaitem", txtnamaitem.Text)
                     cmd2.Parameters.AddWithValue("@rak", txtrak.Text)
                     cmd2.Parameters.AddWithValue("@supplier", cmbsupplier.Text)
@@ -260,6 +261,7 @@ Public Class FormInputItem
                     cmd2.Parameters.AddWithValue("@kategoriitem", Kategoriitem)
                     cmd2.Parameters.AddWithValue("@kodeitem", txtkodeitem.Text)
                     cmd2.ExecuteNonQuery()
+                    End Using
                 End Using
 
                 MessageBox.Show("Data Berhasil Diedit", "Informasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
