@@ -30,6 +30,8 @@ Public Class FormListPO
             listproduk.SubItems.Add(Rd!JatuhTempo.ToString)
             lvlistpo.Items.Add(listproduk)
         Loop
+        Rd.Close()
+        Cmd.Dispose()
     End Sub
 
     Private Sub Lvlistpo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvlistpo.SelectedIndexChanged
