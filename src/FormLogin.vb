@@ -263,7 +263,7 @@ Public Class FormLogin
         Rd.Close()
     End Sub
     ''' <summary>
-    ''' Any exception anywhere in this login path ends in the same database connection message.
+    ''' Any exception anywhere in this login path shows its own message and returns to the login form.
     ''' </summary>
     Private Sub Cmdlogin_Click(sender As Object, e As EventArgs) Handles cmdlogin.Click
         ' Cek apakah input kosong
@@ -384,7 +384,11 @@ Public Class FormLogin
             End Using
         Catch ex As Exception
             ' Tampilkan pesan jika terjadi kesalahan saat login
-            MessageBox.Show("Gagal terhubung ke database. Jalankan menggunakan Run as Administrator.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If Not Me.Visible Then
+                FormMenuUtama.Hide()
+                Me.Show()
+            End If
+            MessageBox.Show("Terjadi kesalahan saat login: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     ''' <summary>
