@@ -63,6 +63,7 @@ Partial Public Class FormMenuUtama
             lvitem.SubItems.Add(Rd!NamaItem.ToString())
             lvlistiteminputso.Items.Add(lvitem)
         Loop
+        Rd.Close()
     End Sub
 
     Private Sub Txtcariinputso_TextChanged(sender As Object, e As EventArgs) Handles txtcariinputso.TextChanged
@@ -78,6 +79,7 @@ Partial Public Class FormMenuUtama
             lvitem.SubItems.Add(Rd!NamaItem.ToString())
             lvlistiteminputso.Items.Add(lvitem)
         Loop
+        Rd.Close()
     End Sub
 
     ''' <summary>
@@ -93,14 +95,14 @@ Partial Public Class FormMenuUtama
                 If rdbarcode.HasRows Then
                     Do While rdbarcode.Read()
                         ' Values follow the column order set in BuatTabelInputSO. StokFisik starts
-                        ' at "0", Selisih starts as StokItem and TotalSelisih as StokItem ×
-                        ' HargaPokok, until StokFisik is edited.
-                        tabelinputso.Rows.Add(rdbarcode!KodeItem.ToString(), rdbarcode!NamaItem.ToString(), rdbarcode!Supplier.ToString(), rdbarcode!Jenis.ToString(), rdbarcode!StokItem.ToString(), "0", rdbarcode!StokItem.ToString(), rdbarcode!HargaPokok.ToString(), CDbl(rdbarcode!StokItem.ToString()) * CDbl(rdbarcode!HargaPokok.ToString()))
+                        ' at "0", Selisih starts as minus StokItem and TotalSelisih as minus
+                        ' StokItem × HargaPokok, until StokFisik is edited.
+                        tabelinputso.Rows.Add(rdbarcode!KodeItem.ToString(), rdbarcode!NamaItem.ToString(), rdbarcode!Supplier.ToString(), rdbarcode!Jenis.ToString(), rdbarcode!StokItem.ToString(), "0", (0 - CDbl(rdbarcode!StokItem.ToString())).ToString(), rdbarcode!HargaPokok.ToString(), (0 - CDbl(rdbarcode!StokItem.ToString())) * CDbl(rdbarcode!HargaPokok.ToString()))
                     Loop
+                    ' Clearing the box raises this handler again with an empty barcode before the
+                    ' outer call finishes, so the scroll step below runs twice.
+                    txtbarcodeinputso.Text = ""
                 End If
-                ' Clearing the box raises this handler again with an empty barcode before the
-                ' outer call finishes, so the scroll step below runs twice.
-                txtbarcodeinputso.Text = ""
             End Using
         End Using
         If tabelinputso.Rows.Count > 0 Then
@@ -122,7 +124,7 @@ Partial Public Class FormMenuUtama
                 cmdlist.Parameters.AddWithValue("@barcode", selectedItem.SubItems(0).Text)
                 Using rdlist = cmdlist.ExecuteReader()
                     Do While rdlist.Read()
-                        tabelinputso.Rows.Add(rdlist!KodeItem.ToString(), rdlist!NamaItem.ToString(), rdlist!Supplier.ToString(), rdlist!Jenis.ToString(), rdlist!StokItem.ToString(), "0", rdlist!StokItem.ToString(), rdlist!HargaPokok.ToString(), CDbl(rdlist!StokItem.ToString()) * CDbl(rdlist!HargaPokok.ToString()))
+                        tabelinputso.Rows.Add(rdlist!KodeItem.ToString(), rdlist!NamaItem.ToString(), rdlist!Supplier.ToString(), rdlist!Jenis.ToString(), rdlist!StokItem.ToString(), "0", (0 - CDbl(rdlist!StokItem.ToString())).ToString(), rdlist!HargaPokok.ToString(), (0 - CDbl(rdlist!StokItem.ToString())) * CDbl(rdlist!HargaPokok.ToString()))
                     Loop
                 End Using
             End Using
@@ -151,7 +153,7 @@ Partial Public Class FormMenuUtama
                 tabelinputso.Rows(e.RowIndex).Cells("Selisih").Value = selisih
 
                 ' Menghitung "TotalSelisih" sebagai Selisih * HargaPokok
-                Dim totalSelisih As Integer = selisih * hpp
+                Dim totalSelisih As Double = CDbl(selisih) * hpp
                 tabelinputso.Rows(e.RowIndex).Cells("TotalSelisih").Value = totalSelisih
             Else
                 ' Tampilkan error jika nilai input bukan Integer
@@ -210,8 +212,8 @@ Partial Public Class FormMenuUtama
                     Cmd.Parameters.AddWithValue("@noso", txtnoso.Text)
                     Cmd.Parameters.AddWithValue("@kode", tabelinputso.Rows(a).Cells(0).Value)
                     Rd = Cmd.ExecuteReader()
-                    ' Rows with no stored record for this NoSO and KodeItem are skipped, so items
-                    ' added while editing are never saved.
+                    ' Rows with no stored record for this NoSO and KodeItem are inserted, so items
+                    ' added while editing are saved as new records.
                     If Rd.HasRows Then
                         Rd.Read()
                         ' Only the counted values change; StokItem and HargaPokok keep their saved
@@ -227,6 +229,23 @@ Partial Public Class FormMenuUtama
                         Cmdupdate.Parameters.AddWithValue("@noso", txtnoso.Text)
                         Cmdupdate.Parameters.AddWithValue("@kode", tabelinputso.Rows(a).Cells(0).Value)
                         Cmdupdate.ExecuteNonQuery()
+                    Else
+                        Dim Tgl As String = DateTimeInputSO.Value.ToString("yyyy/MM/dd")
+                        Dim Cmdinsert As New SQLiteCommand("Insert into Tb_StockOpname values (@noso, @tanggal, @kodeitem, @namaitem, @supplier, @jenis, @stokitem, @stokfisik, @selisih, @hargapokok, @totalselisih, @petugas, @status)", Conn)
+                        Cmdinsert.Parameters.AddWithValue("@noso", txtnoso.Text)
+                        Cmdinsert.Parameters.AddWithValue("@tanggal", Tgl)
+                        Cmdinsert.Parameters.AddWithValue("@kodeitem", tabelinputso.Rows(a).Cells(0).Value)
+                        Cmdinsert.Parameters.AddWithValue("@namaitem", tabelinputso.Rows(a).Cells(1).Value)
+                        Cmdinsert.Parameters.AddWithValue("@supplier", tabelinputso.Rows(a).Cells(2).Value)
+                        Cmdinsert.Parameters.AddWithValue("@jenis", tabelinputso.Rows(a).Cells(3).Value)
+                        Cmdinsert.Parameters.AddWithValue("@stokitem", tabelinputso.Rows(a).Cells(4).Value)
+                        Cmdinsert.Parameters.AddWithValue("@stokfisik", tabelinputso.Rows(a).Cells(5).Value)
+                        Cmdinsert.Parameters.AddWithValue("@selisih", tabelinputso.Rows(a).Cells(6).Value)
+                        Cmdinsert.Parameters.AddWithValue("@hargapokok", tabelinputso.Rows(a).Cells(7).Value)
+                        Cmdinsert.Parameters.AddWithValue("@totalselisih", tabelinputso.Rows(a).Cells(8).Value)
+                        Cmdinsert.Parameters.AddWithValue("@petugas", txtpetugasso.Text)
+                        Cmdinsert.Parameters.AddWithValue("@status", "INPUT")
+                        Cmdinsert.ExecuteNonQuery()
                     End If
                     Rd.Close()
                 Next
@@ -327,6 +346,7 @@ Partial Public Class FormMenuUtama
             lvitem.SubItems.Add(Rd!Tanggal.ToString())
             lvdaftarso.Items.Add(lvitem)
         Loop
+        Rd.Close()
     End Sub
 
     Private Sub Lvdaftarso_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvdaftarso.SelectedIndexChanged

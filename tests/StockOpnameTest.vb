@@ -99,6 +99,35 @@ Public Class StockOpnameTest
     End Sub
 
     <Fact>
+    Public Sub EditSOMenyimpanItemBaruDariBarcodeYangDiketik()
+        Jalankan(
+            Sub()
+                SiapkanItem()
+                Perintah("INSERT INTO Tb_ListItem VALUES ('BRG003', '8991003', 'Teh Celup', 6, 'Pcs', 'A3', 'Minuman', 4000, 6000, 'Barang', 'IDR', 'Sumber Jaya', 'Dijual', 'Umum')")
+                SiapkanSO("SO250002", "INPUT")
+                Dim menu = BukaStockOpname(Function(m) m.TabPageInputSO)
+                SaatDialog = Sub(f) DirectCast(f, FormDaftarSO).lvlistso.Items(0).Selected = True
+                menu.cmddaftarso.PerformClick()
+                Assert.Equal("Edit", menu.cmdsimpaninputso.Text)
+
+                ' a barcode typed one character at a time adds its item once it is whole; not yet
+                ' counted, its physical stock 0 is 6 short
+                For Each c In "8991003"
+                    menu.txtbarcodeinputso.Text &= c
+                Next
+                Dim tabel = menu.tabelinputso
+                Assert.Equal(3, tabel.Rows.Count)
+                Assert.Equal({"BRG003", "0", "-6", "-24000"}, {0, 5, 6, 8}.Select(Function(k) tabel.Rows(2).Cells(k).Value.ToString()))
+                Assert.Equal("", menu.txtbarcodeinputso.Text)
+
+                Jawaban.Enqueue(DialogResult.Yes)
+                menu.cmdsimpaninputso.PerformClick()
+                Assert.Equal("Stock Opname telah berhasil diedit", PesanTerakhir())
+                Assert.Equal(1L, Nilai("SELECT COUNT(*) FROM Tb_StockOpname WHERE NoSO = 'SO250002' AND KodeItem = 'BRG003' AND StokItem = 6 AND StokFisik = 0 AND Selisih = -6 AND TotalSelisih = -24000 AND Petugas = 'Andi' AND Status = 'INPUT'"))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SinkronPlusDanMinusMenyesuaikanStok()
         Jalankan(
             Sub()
