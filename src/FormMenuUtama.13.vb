@@ -103,13 +103,14 @@ Partial Public Class FormMenuUtama
                     Dim updatedata As String = "UPDATE Tb_Satuan SET 
                                       Satuan = @satuan,
                                       Keterangan = @keterangan WHERE KodeSatuan = @kodesatuan"
-                    Dim Command As New SQLiteCommand(updatedata, connection)
+                    Using Command As New SQLiteCommand(updatedata, connection)
                     ' Parameters are matched by name, so the order they are added in need not
                     ' follow the SQL text.
                     Command.Parameters.AddWithValue("@satuan", txtsatuan.Text)
                     Command.Parameters.AddWithValue("@keterangan", txtketerangansatuan.Text)
                     Command.Parameters.AddWithValue("@kodesatuan", txtkodesatuan.Text)
                     Command.ExecuteNonQuery()
+                    End Using
                 End Using
                 MessageBox.Show("Data Berhasil Diedit", "Informasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Call KondisiAwalPengaturanUmum()
@@ -235,11 +236,12 @@ Partial Public Class FormMenuUtama
                     Dim updatedata As String = "UPDATE Tb_JenisItem SET 
                                       Jenis = @jenis,
                                       Keterangan = @keterangan WHERE KodeJenis = @kodejenis"
-                    Dim Command As New SQLiteCommand(updatedata, connection)
+                    Using Command As New SQLiteCommand(updatedata, connection)
                     Command.Parameters.AddWithValue("@jenis", txtjenis.Text)
                     Command.Parameters.AddWithValue("@keterangan", txtketeranganjenis.Text)
                     Command.Parameters.AddWithValue("@kodejenis", txtkodejenis.Text)
                     Command.ExecuteNonQuery()
+                    End Using
                 End Using
                 MessageBox.Show("Data Berhasil Diedit", "Informasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Call KondisiAwalPengaturanUmum()
@@ -362,12 +364,13 @@ Partial Public Class FormMenuUtama
                                       NamaSupplier = @namasupplier,
                                       Alamat = @alamat,
                                       NoHP = @nohp WHERE IdSupplier = @idsupplier"
-                    Dim Command As New SQLiteCommand(updatedata, connection)
+                    Using Command As New SQLiteCommand(updatedata, connection)
                     Command.Parameters.AddWithValue("@namasupplier", txtnamasupplier.Text)
                     Command.Parameters.AddWithValue("@alamat", txtalamatsupplier.Text)
                     Command.Parameters.AddWithValue("@nohp", txtnohpsupplier.Text)
                     Command.Parameters.AddWithValue("@idsupplier", txtidsupplier.Text)
                     Command.ExecuteNonQuery()
+                    End Using
                 End Using
                 MessageBox.Show("Data Berhasil Diedit", "Informasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Call KondisiAwalPengaturanUmum()
@@ -492,12 +495,13 @@ Partial Public Class FormMenuUtama
                                       NamaCustomer = @namacustomer,
                                       Alamat = @alamat,
                                       NoHP = @nohp WHERE IdCustomer = @idcustomer"
-                    Dim Command As New SQLiteCommand(updatedata, connection)
+                    Using Command As New SQLiteCommand(updatedata, connection)
                     Command.Parameters.AddWithValue("@namacustomer", txtnamacustomer.Text)
                     Command.Parameters.AddWithValue("@alamat", txtalamatcustomer.Text)
                     Command.Parameters.AddWithValue("@nohp", txtnohpcustomer.Text)
                     Command.Parameters.AddWithValue("@idcustomer", txtidcustomer.Text)
                     Command.ExecuteNonQuery()
+                    End Using
                 End Using
                 MessageBox.Show("Data Berhasil Diedit", "Informasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Call KondisiAwalPengaturanUmum()
