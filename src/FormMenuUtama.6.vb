@@ -66,6 +66,7 @@ Partial Public Class FormMenuUtama
 
             lvlistpostok.Items.Add(list)
         Loop
+        Rd.Close()
     End Sub
 
     Public Sub NomorTransaksi()
@@ -174,10 +175,9 @@ Partial Public Class FormMenuUtama
                 Dim nilaiBaru As Integer = jumlah * newValue
                 ' Integer / Integer in VB produces a Double, which is rounded back to Integer.
                 ' With TotalHarga 100000, Jumlah 2 and 12 pieces per unit, nilaiBaru is 24 and the
-                ' per-piece cost is 100000 / 24 = 4166.67, stored as 4167. A piece count of 0
-                ' gives an infinite quotient, and converting it to Integer throws
-                ' OverflowException.
-                Dim harga As Integer = hargaSatuan / nilaiBaru
+                ' per-piece cost is 100000 / 24 = 4166.67, stored as 4167. A total piece count of
+                ' 0 leaves the per-piece cost at 0.
+                Dim harga As Integer = If(nilaiBaru = 0, 0, hargaSatuan / nilaiBaru)
 
                 ' Memperbarui nilai pada sel "SubTotalPcs" dan "HargaBeliPcs"
                 tabelstokgudang.Rows(e.RowIndex).Cells("SubTotalPcs").Value = nilaiBaru
@@ -209,6 +209,7 @@ Partial Public Class FormMenuUtama
 
             lvlistpostok.Items.Add(list)
         Loop
+        Rd.Close()
     End Sub
 
     Private Sub Cmdsavestokgudang_Click(sender As Object, e As EventArgs) Handles cmdsavestokgudang.Click
@@ -310,7 +311,7 @@ Partial Public Class FormMenuUtama
 
                 ' The pieces received are added to the item's current StokItem. Cell 8 holds the
                 ' Integer set when JumlahPcs was edited.
-                cmdStok.Parameters.AddWithValue("@stokitem", Rd.Item("StokItem") + tabelstokgudang.Rows(i).Cells(8).Value)
+                cmdStok.Parameters.AddWithValue("@stokitem", Rd.Item("StokItem") + CInt(Val(tabelstokgudang.Rows(i).Cells(8).Value)))
                 cmdStok.Parameters.AddWithValue("@kode", tabelstokgudang.Rows(i).Cells(2).Value)
 
                 cmdStok.ExecuteNonQuery()
@@ -459,6 +460,7 @@ Partial Public Class FormMenuUtama
 
             lvitemkonsinyasi.Items.Add(list)
         Loop
+        Rd.Close()
     End Sub
 
     Public Sub BuatTabelKonsinyasi()
@@ -514,6 +516,7 @@ Partial Public Class FormMenuUtama
 
             lvitemkonsinyasi.Items.Add(list)
         Loop
+        Rd.Close()
     End Sub
 
     Public Sub NomorKonsinyasi()
@@ -560,6 +563,7 @@ Partial Public Class FormMenuUtama
 
             lvitemkonsinyasi.Items.Add(list)
         Loop
+        Rd.Close()
     End Sub
 
     Private Sub Lvitemkonsinyasi_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvitemkonsinyasi.SelectedIndexChanged
