@@ -11,9 +11,9 @@ Partial Public Class FormMenuUtama
 
                 ' The cell order is code, name, supplier, type, price, quantity, unit, subtotal.
                 ' The save reads cells by these indexes, so the column order must not change.
-                ' Subtotal example: price 2500 × quantity 4 = 10000. A product outside the Integer
-                ' range raises OverflowException.
-                tabelitemkonsinyasi.Rows.Add(lblkodekonsinyasi.Text, lblbarangkonsinyasi.Text, txtsupplierkonsinyasi.Text, lbljeniskonsinyasi.Text, hrg.ToString(), jml.ToString(), cmbsatuankonsinyasi.Text, (hrg * jml).ToString())
+                ' Subtotal example: price 2500 × quantity 4 = 10000. The product is computed as
+                ' Long, so it may exceed the Integer range.
+                tabelitemkonsinyasi.Rows.Add(lblkodekonsinyasi.Text, lblbarangkonsinyasi.Text, txtsupplierkonsinyasi.Text, lbljeniskonsinyasi.Text, hrg.ToString(), jml.ToString(), cmbsatuankonsinyasi.Text, (CLng(hrg) * jml).ToString())
             Else
                 MessageBox.Show("Jumlah dan Harga harus berupa angka!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
@@ -35,12 +35,12 @@ Partial Public Class FormMenuUtama
     End Sub
 
     Sub RumusSubTotalKonsinyasi()
-        Dim total As Integer = 0
+        Dim total As Long = 0
 
         For i = 0 To tabelitemkonsinyasi.Rows.Count - 1
-            ' Each SubTotal cell must convert to Int32. Cells hold either text from the insert or
+            ' Each SubTotal cell must convert to Int64. Cells hold either text from the insert or
             ' an Integer from the edit handler.
-            total += Convert.ToInt32(tabelitemkonsinyasi.Rows(i).Cells(7).Value)
+            total += Convert.ToInt64(tabelitemkonsinyasi.Rows(i).Cells(7).Value)
         Next
 
         ' N0 adds thousand separators from the current culture, so 10000 may show as "10,000" or
@@ -64,7 +64,7 @@ Partial Public Class FormMenuUtama
                 ' The other cell of the pair is assumed to hold a number already. CInt throws if
                 ' it does not.
                 Dim jumlah As Integer = CInt(tabelitemkonsinyasi.Rows(e.RowIndex).Cells("Jumlah").Value)
-                Dim subtotal As Integer = jumlah * harga
+                Dim subtotal As Long = CLng(jumlah) * harga
                 tabelitemkonsinyasi.Rows(e.RowIndex).Cells("SubTotal").Value = subtotal
             Else
                 MessageBox.Show("Nilai yang diinput harus angka!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -74,7 +74,7 @@ Partial Public Class FormMenuUtama
             Dim jumlah As Integer
             If Integer.TryParse(tabelitemkonsinyasi.Rows(e.RowIndex).Cells("Jumlah").Value.ToString(), jumlah) Then
                 Dim harga As Integer = CInt(tabelitemkonsinyasi.Rows(e.RowIndex).Cells("Harga").Value)
-                Dim subtotal As Integer = harga * jumlah
+                Dim subtotal As Long = CLng(harga) * jumlah
                 tabelitemkonsinyasi.Rows(e.RowIndex).Cells("SubTotal").Value = subtotal
             Else
                 MessageBox.Show("Nilai yang diinput harus angka!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -291,6 +291,7 @@ Partial Public Class FormMenuUtama
             lvitm.SubItems.Add(Rd("Supplier").ToString)
             lvitemreturkonsinyasi.Items.Add(lvitm)
         Loop
+        Rd.Close()
     End Sub
     Sub BuatTabelReturKonsinyasi()
         tabelitemreturkonsinyasi.Columns.Clear()
@@ -344,6 +345,7 @@ Partial Public Class FormMenuUtama
             lvitm.SubItems.Add(Rd("Supplier").ToString)
             lvitemreturkonsinyasi.Items.Add(lvitm)
         Loop
+        Rd.Close()
     End Sub
 
     'No Retur
@@ -387,6 +389,7 @@ Partial Public Class FormMenuUtama
             lvitm.SubItems.Add(Rd("Supplier").ToString)
             lvitemreturkonsinyasi.Items.Add(lvitm)
         Loop
+        Rd.Close()
     End Sub
 
     Private Sub Lvitemreturkonsinyasi_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvitemreturkonsinyasi.SelectedIndexChanged
@@ -409,7 +412,7 @@ Partial Public Class FormMenuUtama
             Dim hrg As Integer
             If Integer.TryParse(txtjumlahreturkonsinyasi.Text, jml) AndAlso Integer.TryParse(txthargareturkonsinyasi.Text, hrg) Then
 
-                tabelitemreturkonsinyasi.Rows.Add(lblkodereturkonsinyasi.Text, lblbarangreturkonsinyasi.Text, txtsupplierreturkonsinyasi.Text, lbljenisreturkonsinyasi.Text, hrg.ToString(), jml.ToString(), cmbsatuanreturkonsinyasi.Text, (hrg * jml).ToString())
+                tabelitemreturkonsinyasi.Rows.Add(lblkodereturkonsinyasi.Text, lblbarangreturkonsinyasi.Text, txtsupplierreturkonsinyasi.Text, lbljenisreturkonsinyasi.Text, hrg.ToString(), jml.ToString(), cmbsatuanreturkonsinyasi.Text, (CLng(hrg) * jml).ToString())
             Else
                 MessageBox.Show("Jumlah dan Harga harus berupa angka!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
@@ -430,12 +433,12 @@ Partial Public Class FormMenuUtama
         End If
     End Sub
     Sub RumusSubTotalReturKonsinyasi()
-        Dim total As Integer = 0
+        Dim total As Long = 0
 
         For i = 0 To tabelitemreturkonsinyasi.Rows.Count - 1
-            ' Each SubTotal cell must convert to Int32, so a non-numeric subtotal stops the sum
+            ' Each SubTotal cell must convert to Int64, so a non-numeric subtotal stops the sum
             ' with an exception.
-            total += Convert.ToInt32(tabelitemreturkonsinyasi.Rows(i).Cells(7).Value)
+            total += Convert.ToInt64(tabelitemreturkonsinyasi.Rows(i).Cells(7).Value)
         Next
 
         lblrupiahreturkonsinyasi.Text = total.ToString("N0")
@@ -451,7 +454,7 @@ Partial Public Class FormMenuUtama
             Dim harga As Integer
             If Integer.TryParse(tabelitemreturkonsinyasi.Rows(e.RowIndex).Cells("Harga").Value.ToString(), harga) Then
                 Dim jumlah As Integer = CInt(tabelitemreturkonsinyasi.Rows(e.RowIndex).Cells("Jumlah").Value)
-                Dim subtotal As Integer = jumlah * harga
+                Dim subtotal As Long = CLng(jumlah) * harga
                 tabelitemreturkonsinyasi.Rows(e.RowIndex).Cells("SubTotal").Value = subtotal
             Else
                 MessageBox.Show("Nilai yang diinput harus angka!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -465,7 +468,7 @@ Partial Public Class FormMenuUtama
             ' throws here.
             If Integer.TryParse(tabelitemreturkonsinyasi.Rows(e.RowIndex).Cells("Jumlah").Value.ToString(), jumlah) Then
                 Dim harga As Integer = CInt(tabelitemreturkonsinyasi.Rows(e.RowIndex).Cells("Harga").Value)
-                Dim subtotal As Integer = harga * jumlah
+                Dim subtotal As Long = CLng(harga) * jumlah
                 tabelitemreturkonsinyasi.Rows(e.RowIndex).Cells("SubTotal").Value = subtotal
             Else
                 MessageBox.Show("Nilai yang diinput harus angka!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
