@@ -284,6 +284,7 @@ Partial Public Class FormMenuUtama
             TampilListItem.SubItems.Add(Rd.Item("Jenis").ToString)
             lvlistitempenjualan.Items.Add(TampilListItem)
         Loop
+        Rd.Close()
     End Sub
 
     Private Sub Txtcaripenjualan_TextChanged(sender As Object, e As EventArgs) Handles txtcaripenjualan.TextChanged
@@ -301,6 +302,7 @@ Partial Public Class FormMenuUtama
             TampilListItem.SubItems.Add(Rd.Item("Jenis").ToString)
             lvlistitempenjualan.Items.Add(TampilListItem)
         Loop
+        Rd.Close()
     End Sub
 
     Private Sub Txtbarcodepenjualan_KeyDown(sender As Object, e As KeyEventArgs) Handles txtbarcodepenjualan.KeyDown
