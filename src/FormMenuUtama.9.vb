@@ -8,6 +8,9 @@ Partial Public Class FormMenuUtama
         If txtnoorder.Text = "" Or txttunaipenjualan.Text = "" Or lblitempenjualan.Text = "" Or lblrupiahpenjualan.Text = "" Then
             MessageBox.Show("Data belum lengkap, Silahkan isi terlebih dahulu !", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
+        ElseIf Val(txttunaipenjualan.Text) < Val(lblrupiahpenjualan.Text.Replace(",", "")) Then
+            MessageBox.Show("Uang tunai kurang dari total belanja !", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         Else
             ' The two button texts differ only by a trailing space. "Bayar" saves a new sale, and
             ' "Bayar " takes the path where rows for this order may already exist. Changing either

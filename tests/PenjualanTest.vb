@@ -54,6 +54,11 @@ Public Class PenjualanTest
                 Assert.Equal("55,000", menu.lblrupiahpenjualan.Text)
 
                 menu.cmbcustomerpenjualan.SelectedItem = "Budi"
+                ' cash short of the total is refused and nothing is saved
+                menu.txttunaipenjualan.Text = "50000"
+                menu.cmdbayarpenjualan.PerformClick()
+                Assert.Equal("Uang tunai kurang dari total belanja !", PesanTerakhir())
+                Assert.Equal(0L, Nilai("SELECT COUNT(*) FROM Tb_Penjualan"))
                 menu.txttunaipenjualan.Text = "100000"
                 Assert.Equal("45000", menu.txtkembalianpenjualan.Text)
 
