@@ -31,6 +31,7 @@ Public Class FormPendingPenjualan
             lvi.SubItems.Add(Rd!Tanggal.ToString)
             lvlistpending.Items.Add(lvi)
         Loop
+        Rd.Close()
     End Sub
 
     ''' <summary>
@@ -81,7 +82,7 @@ Public Class FormPendingPenjualan
                     End If
                 End Using
             End Using
-            ' Closes the shared reader left open by UpdateListPending.
+            ' Closes the shared reader if it is still open.
             Rd.Close()
         End If
         Me.Close()
