@@ -25,6 +25,7 @@ Partial Public Class FormMenuUtama
             LsItm.SubItems.Add(Rd("Supplier").ToString)
             lvitempo.Items.Add(LsItm)
         End While
+        Rd.Close()
     End Sub
 
     Public Sub BuatTabelPO()
@@ -74,6 +75,7 @@ Partial Public Class FormMenuUtama
             LsItm.SubItems.Add(Rd("Supplier").ToString)
             lvitempo.Items.Add(LsItm)
         End While
+        Rd.Close()
     End Sub
 
     Private Sub Txtsupplierpo_TextChanged(sender As Object, e As EventArgs) Handles txtsupplierpo.TextChanged
@@ -134,6 +136,7 @@ Partial Public Class FormMenuUtama
             LsItm.SubItems.Add(Rd("Supplier").ToString)
             lvitempo.Items.Add(LsItm)
         End While
+        Rd.Close()
     End Sub
 
     Private Sub Lvitempo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvitempo.SelectedIndexChanged

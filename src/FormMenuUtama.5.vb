@@ -53,6 +53,7 @@ Partial Public Class FormMenuUtama
             ls.SubItems.Add(Rd.Item("JatuhTempo").ToString)
             lvlistpopenerimaan.Items.Add(ls)
         Loop
+        Rd.Close()
     End Sub
 
     Private Sub Txtcarisupplier_TextChanged(sender As Object, e As EventArgs) Handles txtcarisupplier.TextChanged
@@ -70,6 +71,7 @@ Partial Public Class FormMenuUtama
             ls.SubItems.Add(Rd.Item("JatuhTempo").ToString)
             lvlistpopenerimaan.Items.Add(ls)
         Loop
+        Rd.Close()
     End Sub
 
     Private Sub Lvlistpopenerimaan_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvlistpopenerimaan.SelectedIndexChanged
@@ -391,6 +393,7 @@ Partial Public Class FormMenuUtama
             ls.SubItems.Add(Rd.Item("Tanggal").ToString)
             lvdaftarpopembelian.Items.Add(ls)
         Loop
+        Rd.Close()
     End Sub
 
     Private Sub Txtcaridaftar_TextChanged(sender As Object, e As EventArgs) Handles txtcaridaftar.TextChanged
@@ -407,6 +410,7 @@ Partial Public Class FormMenuUtama
             ls.SubItems.Add(Rd.Item("Tanggal").ToString)
             lvdaftarpopembelian.Items.Add(ls)
         Loop
+        Rd.Close()
     End Sub
 
     Private Sub Lvdaftarpopembelian_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvdaftarpopembelian.SelectedIndexChanged
