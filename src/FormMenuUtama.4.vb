@@ -159,11 +159,11 @@ Partial Public Class FormMenuUtama
             Dim jumlah As Integer
             Dim harga As Integer
             ' TryParse accepts only whole numbers within Integer range, so "12.5" or "1.000" are
-            ' rejected. The product harga * jumlah is also Integer, and it throws
-            ' OverflowException above 2,147,483,647 (for example 2,000,000 × 1,100).
+            ' rejected. The product harga * jumlah is computed as Long, so it may exceed the
+            ' Integer range (for example 2,000,000 × 1,100).
             If Integer.TryParse(txtjumlahpo.Text, jumlah) AndAlso Integer.TryParse(txthargapo.Text, harga) Then
                 ' Jika berhasil, lanjutkan dengan menambahkan ke tabelitempo
-                tabelitempo.Rows.Add({lblkodepo.Text, lblbarangpo.Text, txtsupplierpo.Text, lbljenispo.Text, harga.ToString, jumlah.ToString, cmbsatuanpo.Text, (harga * jumlah).ToString})
+                tabelitempo.Rows.Add({lblkodepo.Text, lblbarangpo.Text, txtsupplierpo.Text, lbljenispo.Text, harga.ToString, jumlah.ToString, cmbsatuanpo.Text, (CLng(harga) * jumlah).ToString})
             Else
                 ' Jika input tidak valid, tampilkan pesan kesalahan
                 MessageBox.Show("Jumlah dan Harga harus berupa angka!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -191,11 +191,11 @@ Partial Public Class FormMenuUtama
     End Sub
 
     Public Sub RumusSubTotalPO()
-        Dim subtotalpo As Integer = 0
+        Dim subtotalpo As Long = 0
         For i As Integer = 0 To tabelitempo.Rows.Count - 1
             ' Column 7 is SubTotal by position, so the column order set in BuatTabelPO must stay.
             ' An empty cell counts as 0. Example: 15000×4 and 2500×10 give "Rp 85000".
-            subtotalpo += Convert.ToInt32(tabelitempo.Rows(i).Cells(7).Value)
+            subtotalpo += Convert.ToInt64(tabelitempo.Rows(i).Cells(7).Value)
         Next
         txtsubtotalpo.Text = "Rp " + subtotalpo.ToString()
     End Sub
@@ -217,18 +217,18 @@ Partial Public Class FormMenuUtama
 
     Private Sub Txtsubtotalpo_TextChanged(sender As Object, e As EventArgs) Handles txtsubtotalpo.TextChanged
         ' Depends on the "Rp " + integer format written by RumusSubTotalPO. Any other text makes
-        ' Integer.Parse throw. Example: "Rp 150000" with a down payment of 50000 gives "Rp
+        ' Long.Parse throw. Example: "Rp 150000" with a down payment of 50000 gives "Rp
         ' 100000".
-        Dim x As Integer = Integer.Parse(txtsubtotalpo.Text.Replace("Rp ", ""))
+        Dim x As Long = Long.Parse(txtsubtotalpo.Text.Replace("Rp ", ""))
         ' Val reads only up to the first non-numeric character, so "50.000" counts as 50, and an
         ' empty box counts as 0.
-        Dim sisapo As Integer = x - Val(txtdppo.Text)
+        Dim sisapo As Long = x - Val(txtdppo.Text)
         txtkekuranganpo.Text = "Rp " + sisapo.ToString()
     End Sub
 
     Private Sub Txtdppo_TextChanged(sender As Object, e As EventArgs) Handles txtdppo.TextChanged
-        Dim saat As Integer = Integer.Parse(txtsubtotalpo.Text.Replace("Rp ", ""))
-        Dim sisa As Integer = saat - Val(txtdppo.Text)
+        Dim saat As Long = Long.Parse(txtsubtotalpo.Text.Replace("Rp ", ""))
+        Dim sisa As Long = saat - Val(txtdppo.Text)
         txtkekuranganpo.Text = "Rp " + sisa.ToString()
         ' Spreads the down payment evenly over the lines. For example, 90000 over 3 lines gives
         ' 30000, and that share is what gets saved as UangMuka on each row. Val returns a Double,
@@ -251,7 +251,7 @@ Partial Public Class FormMenuUtama
             Dim hargapo As Integer
             If Integer.TryParse(tabelitempo.Rows(e.RowIndex).Cells("Harga").Value.ToString(), hargapo) Then
                 Dim jumlahpo As Integer = CInt(tabelitempo.Rows(e.RowIndex).Cells("Jumlah").Value)
-                Dim subtotalpo As Integer = jumlahpo * hargapo
+                Dim subtotalpo As Long = CLng(jumlahpo) * hargapo
                 tabelitempo.Rows(e.RowIndex).Cells("SubTotal").Value = subtotalpo
             Else
                 MessageBox.Show("Nilai yang diinput harus angka!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -263,7 +263,7 @@ Partial Public Class FormMenuUtama
             Dim jumlahpo As Integer
             If Integer.TryParse(tabelitempo.Rows(e.RowIndex).Cells("Jumlah").Value.ToString(), jumlahpo) Then
                 Dim hargapo As Integer = CInt(tabelitempo.Rows(e.RowIndex).Cells("Harga").Value)
-                Dim subtotalpo As Integer = hargapo * jumlahpo
+                Dim subtotalpo As Long = CLng(hargapo) * jumlahpo
                 tabelitempo.Rows(e.RowIndex).Cells("SubTotal").Value = subtotalpo
             Else
                 MessageBox.Show("Nilai yang diinput harus angka!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -141,10 +141,9 @@ Partial Public Class FormMenuUtama
             ' An empty or non-integer entry shows an error and rebuilds the columns. Clearing the
             ' columns also drops the loaded rows, so the PO must be selected again.
             If Integer.TryParse(tabelpenerimaan.Rows(e.RowIndex).Cells("Diterima").Value.ToString(), diterima) Then
-                ' Integer arithmetic: a price times quantity above 2,147,483,647 raises
-                ' OverflowException.
+                ' The price times quantity is computed as Long, so it may exceed 2,147,483,647.
                 Dim harga As Integer = CInt(tabelpenerimaan.Rows(e.RowIndex).Cells("Harga").Value)
-                Dim subTotal As Integer = harga * diterima
+                Dim subTotal As Long = CLng(harga) * diterima
                 tabelpenerimaan.Rows(e.RowIndex).Cells("SubTotal").Value = subTotal
             Else
                 MessageBox.Show("Nilai yang diinput harus angka!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -160,14 +159,14 @@ Partial Public Class FormMenuUtama
 
 
     Public Sub RumusSubTotalPenerimaan()
-        Dim sumSub As Integer = 0
+        Dim sumSub As Long = 0
 
         For i As Integer = 0 To tabelpenerimaan.Rows.Count - 1
             Dim SubTotal = tabelpenerimaan.Rows(i).Cells(8).Value
 
             ' Rows whose quantity has not been entered yet have an empty SubTotal and add nothing.
             If SubTotal IsNot Nothing AndAlso Not String.IsNullOrEmpty(SubTotal.ToString()) Then
-                sumSub += Convert.ToInt32(SubTotal)
+                sumSub += Convert.ToInt64(SubTotal)
             End If
         Next
 

@@ -379,11 +379,11 @@ Partial Public Class FormMenuUtama
 
     Public Sub RumusSubTotalPenjualan()
         ' Menampilkan total pada tabel penjualan
-        Dim TotalPenjualan As Integer = 0
+        Dim TotalPenjualan As Long = 0
         For baris As Integer = 0 To tabelpenjualan.Rows.Count - 1
-            ' Convert.ToInt32 turns Nothing into 0, so a row with an empty SubTotal adds nothing
+            ' Convert.ToInt64 turns Nothing into 0, so a row with an empty SubTotal adds nothing
             ' to the total.
-            TotalPenjualan += Convert.ToInt32(tabelpenjualan.Rows(baris).Cells(8).Value)
+            TotalPenjualan += Convert.ToInt64(tabelpenjualan.Rows(baris).Cells(8).Value)
         Next baris
         ' "N0" groups thousands using the current culture. For example, 125000 shows as "125,000"
         ' or "125.000".
@@ -410,9 +410,9 @@ Partial Public Class FormMenuUtama
                     Dim Harga As Integer = tabelpenjualan.Rows(e.RowIndex).Cells("Harga").Value
                     Dim Diskon As Integer = tabelpenjualan.Rows(e.RowIndex).Cells("Diskon").Value
                     ' The discount is a flat amount per line, not a percentage. For example, 15000
-                    ' × 3 − 2000 = 43000. A product past Integer.MaxValue raises
-                    ' OverflowException.
-                    Dim Subtotal As Integer = (Harga * Jumlah) - Diskon
+                    ' × 3 − 2000 = 43000. The product is computed as Long, so it may pass
+                    ' Integer.MaxValue.
+                    Dim Subtotal As Long = (CLng(Harga) * Jumlah) - Diskon
                     ' Writing SubTotal raises CellValueChanged again for column SubTotal. That
                     ' call matches neither branch and only refreshes the totals.
                     tabelpenjualan.Rows(e.RowIndex).Cells("SubTotal").Value = Subtotal
@@ -427,7 +427,7 @@ Partial Public Class FormMenuUtama
                     ' Menghitung subtotal berdasarkan harga, jumlah, dan diskon
                     Dim Harga As Integer = tabelpenjualan.Rows(e.RowIndex).Cells("Harga").Value
                     Dim Jumlah As Integer = tabelpenjualan.Rows(e.RowIndex).Cells("Jumlah").Value
-                    Dim Subtotal As Integer = (Harga * Jumlah) - Diskon
+                    Dim Subtotal As Long = (CLng(Harga) * Jumlah) - Diskon
                     tabelpenjualan.Rows(e.RowIndex).Cells("SubTotal").Value = Subtotal
                 Else
                     MessageBox.Show("Nilai yang diinput harus angka!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
