@@ -1,4 +1,0 @@
-Partial Class FormMenuUtama
-    Inherits System.Windows.Forms.Form
-
-End Class
