@@ -135,11 +135,10 @@ Public Class FormCetakBarcode
         ' 152 is BarcodeWidth 122 plus BarcodeSpacingX 30, and 95 is BarcodeHeight 65 plus
         ' BarcodeSpacingY 30. The last column therefore ends at 50 + 4*152 + 122 = 780, and the
         ' last row at 40 + 11*95 + 65 = 1150.
-        Dim horizontalSpacing As Integer = 152
-        Dim verticalSpacing As Integer = 95
-        For row As Integer = 0 To 11
-            For col As Integer = 0 To 4
-                Dim i As Integer = row * 5 + col
+        Dim horizontalSpacing As Integer = BarcodeWidth + BarcodeSpacingX
+        Dim verticalSpacing As Integer = BarcodeHeight + BarcodeSpacingY
+        For row As Integer = 0 To RowsPerPage - 1
+            For col As Integer = 0 To BarcodesPerRow - 1
                 Dim xPosition As Integer = LeftMargin + col * horizontalSpacing
                 Dim yPosition As Integer = TopMargin + row * verticalSpacing
                 e.Graphics.DrawImage(lblbarcode.Image, xPosition, yPosition, BarcodeWidth, BarcodeHeight)
