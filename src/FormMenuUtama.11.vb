@@ -29,8 +29,8 @@ Partial Public Class FormMenuUtama
                         tanggal = STLabel10.Text
                         ' There is no column list, so Tb_MutasiItem must have exactly these ten
                         ' columns in this order.
-                        Dim SimpanPembelian As String = "Insert into Tb_MutasiItem values (@tanggal, @kodeitem, @namaitem, @supplier, @jenis, @satuan, @stokawal, @stokmasuk, @stokkeluar, @idtransaksi)"
-                        Cmd = New SQLiteCommand(SimpanPembelian, Conn)
+                        Dim SimpanMutasi As String = "Insert into Tb_MutasiItem values (@tanggal, @kodeitem, @namaitem, @supplier, @jenis, @satuan, @stokawal, @stokmasuk, @stokkeluar, @idtransaksi)"
+                        Cmd = New SQLiteCommand(SimpanMutasi, Conn)
                         With Cmd
                             .Parameters.AddWithValue("@tanggal", tanggal)
                             .Parameters.AddWithValue("@kodeitem", tabelsinkronso.Rows(i).Cells(0).Value)
@@ -113,8 +113,8 @@ Partial Public Class FormMenuUtama
                         'Save Mutasi
                         Dim tanggal As String
                         tanggal = STLabel10.Text
-                        Dim SimpanPembelian As String = "Insert into Tb_MutasiItem values (@tanggal, @kodeitem, @namaitem, @supplier, @jenis, @satuan, @stokawal, @stokmasuk, @stokkeluar, @idtransaksi)"
-                        Cmd = New SQLiteCommand(SimpanPembelian, Conn)
+                        Dim SimpanMutasi As String = "Insert into Tb_MutasiItem values (@tanggal, @kodeitem, @namaitem, @supplier, @jenis, @satuan, @stokawal, @stokmasuk, @stokkeluar, @idtransaksi)"
+                        Cmd = New SQLiteCommand(SimpanMutasi, Conn)
                         With Cmd
                             .Parameters.AddWithValue("@tanggal", tanggal)
                             .Parameters.AddWithValue("@kodeitem", tabelsinkronso.Rows(i).Cells(0).Value)

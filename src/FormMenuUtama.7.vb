@@ -131,9 +131,9 @@ Partial Public Class FormMenuUtama
                 ' Stock is read and written back with the received quantity (cell 5) added. A code
                 ' missing from Tb_ListItem gets no stock change but still gets its consignment and
                 ' movement rows.
-                Dim zqry As String = "UPDATE Tb_ListItem SET
+                Dim updatestock As String = "UPDATE Tb_ListItem SET
                                       StokItem = @stokitem WHERE KodeItem = @kode"
-                Dim qryupdate As SQLite.SQLiteCommand = New SQLite.SQLiteCommand(zqry, Conn)
+                Dim qryupdate As SQLite.SQLiteCommand = New SQLite.SQLiteCommand(updatestock, Conn)
                 qryupdate.Parameters.AddWithValue("@stokitem", Rd("StokItem") + tabelitemkonsinyasi.Rows(a).Cells(5).Value)
                 qryupdate.Parameters.AddWithValue("@kode", tabelitemkonsinyasi.Rows(a).Cells(0).Value)
                 qryupdate.ExecuteNonQuery()
