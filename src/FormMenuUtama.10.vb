@@ -172,30 +172,7 @@ Partial Public Class FormMenuUtama
                 ' Each row is its own INSERT with no enclosing transaction, so a failure part-way
                 ' leaves the earlier rows stored under this NoSO.
                 For a As Integer = 0 To tabelinputso.Rows.Count - 1
-                    ' In a .NET custom format, "/" is the current culture's date separator, so the
-                    ' stored text follows the machine's regional settings.
-                    Dim Tgl As String = DateTimeInputSO.Value.ToString("yyyy/MM/dd")
-                    ' The VALUES list is positional and must match the column order of
-                    ' Tb_StockOpname. The cells are read by index 0 to 8, so reordering grid
-                    ' columns changes what is stored.
-                    Dim strsimpan As String = "Insert into Tb_StockOpname values (@noso, @tanggal, @kodeitem, @namaitem, @supplier, @jenis, @stokitem, @stokfisik, @selisih, @hargapokok, @totalselisih, @petugas, @status)"
-                    Cmd = New SQLiteCommand(strsimpan, Conn)
-                    Cmd.Parameters.AddWithValue("@noso", txtnoso.Text)
-                    Cmd.Parameters.AddWithValue("@tanggal", Tgl)
-                    Cmd.Parameters.AddWithValue("@kodeitem", tabelinputso.Rows(a).Cells(0).Value)
-                    Cmd.Parameters.AddWithValue("@namaitem", tabelinputso.Rows(a).Cells(1).Value)
-                    Cmd.Parameters.AddWithValue("@supplier", tabelinputso.Rows(a).Cells(2).Value)
-                    Cmd.Parameters.AddWithValue("@jenis", tabelinputso.Rows(a).Cells(3).Value)
-                    Cmd.Parameters.AddWithValue("@stokitem", tabelinputso.Rows(a).Cells(4).Value)
-                    Cmd.Parameters.AddWithValue("@stokfisik", tabelinputso.Rows(a).Cells(5).Value)
-                    Cmd.Parameters.AddWithValue("@selisih", tabelinputso.Rows(a).Cells(6).Value)
-                    Cmd.Parameters.AddWithValue("@hargapokok", tabelinputso.Rows(a).Cells(7).Value)
-                    Cmd.Parameters.AddWithValue("@totalselisih", tabelinputso.Rows(a).Cells(8).Value)
-                    Cmd.Parameters.AddWithValue("@petugas", txtpetugasso.Text)
-                    ' "INPUT" keeps the count in UpdateSinkronSO, which lists only rows not marked
-                    ' SINKRON.
-                    Cmd.Parameters.AddWithValue("@status", "INPUT")
-                    Cmd.ExecuteNonQuery()
+                    SimpanBarisSO(a)
                 Next
 
                 MessageBox.Show("Stock Opname telah berhasil disimpan", "Informasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -230,22 +207,7 @@ Partial Public Class FormMenuUtama
                         Cmdupdate.Parameters.AddWithValue("@kode", tabelinputso.Rows(a).Cells(0).Value)
                         Cmdupdate.ExecuteNonQuery()
                     Else
-                        Dim Tgl As String = DateTimeInputSO.Value.ToString("yyyy/MM/dd")
-                        Dim Cmdinsert As New SQLiteCommand("Insert into Tb_StockOpname values (@noso, @tanggal, @kodeitem, @namaitem, @supplier, @jenis, @stokitem, @stokfisik, @selisih, @hargapokok, @totalselisih, @petugas, @status)", Conn)
-                        Cmdinsert.Parameters.AddWithValue("@noso", txtnoso.Text)
-                        Cmdinsert.Parameters.AddWithValue("@tanggal", Tgl)
-                        Cmdinsert.Parameters.AddWithValue("@kodeitem", tabelinputso.Rows(a).Cells(0).Value)
-                        Cmdinsert.Parameters.AddWithValue("@namaitem", tabelinputso.Rows(a).Cells(1).Value)
-                        Cmdinsert.Parameters.AddWithValue("@supplier", tabelinputso.Rows(a).Cells(2).Value)
-                        Cmdinsert.Parameters.AddWithValue("@jenis", tabelinputso.Rows(a).Cells(3).Value)
-                        Cmdinsert.Parameters.AddWithValue("@stokitem", tabelinputso.Rows(a).Cells(4).Value)
-                        Cmdinsert.Parameters.AddWithValue("@stokfisik", tabelinputso.Rows(a).Cells(5).Value)
-                        Cmdinsert.Parameters.AddWithValue("@selisih", tabelinputso.Rows(a).Cells(6).Value)
-                        Cmdinsert.Parameters.AddWithValue("@hargapokok", tabelinputso.Rows(a).Cells(7).Value)
-                        Cmdinsert.Parameters.AddWithValue("@totalselisih", tabelinputso.Rows(a).Cells(8).Value)
-                        Cmdinsert.Parameters.AddWithValue("@petugas", txtpetugasso.Text)
-                        Cmdinsert.Parameters.AddWithValue("@status", "INPUT")
-                        Cmdinsert.ExecuteNonQuery()
+                        SimpanBarisSO(a)
                     End If
                     Rd.Close()
                 Next
@@ -255,6 +217,34 @@ Partial Public Class FormMenuUtama
 
             End If
         End If
+    End Sub
+
+    ''' <summary>Inserts grid row a of the count as one Tb_StockOpname record marked INPUT.</summary>
+    Private Sub SimpanBarisSO(a As Integer)
+        ' In a .NET custom format, "/" is the current culture's date separator, so the
+        ' stored text follows the machine's regional settings.
+        Dim Tgl As String = DateTimeInputSO.Value.ToString("yyyy/MM/dd")
+        ' The VALUES list is positional and must match the column order of
+        ' Tb_StockOpname. The cells are read by index 0 to 8, so reordering grid
+        ' columns changes what is stored.
+        Dim strsimpan As String = "Insert into Tb_StockOpname values (@noso, @tanggal, @kodeitem, @namaitem, @supplier, @jenis, @stokitem, @stokfisik, @selisih, @hargapokok, @totalselisih, @petugas, @status)"
+        Cmd = New SQLiteCommand(strsimpan, Conn)
+        Cmd.Parameters.AddWithValue("@noso", txtnoso.Text)
+        Cmd.Parameters.AddWithValue("@tanggal", Tgl)
+        Cmd.Parameters.AddWithValue("@kodeitem", tabelinputso.Rows(a).Cells(0).Value)
+        Cmd.Parameters.AddWithValue("@namaitem", tabelinputso.Rows(a).Cells(1).Value)
+        Cmd.Parameters.AddWithValue("@supplier", tabelinputso.Rows(a).Cells(2).Value)
+        Cmd.Parameters.AddWithValue("@jenis", tabelinputso.Rows(a).Cells(3).Value)
+        Cmd.Parameters.AddWithValue("@stokitem", tabelinputso.Rows(a).Cells(4).Value)
+        Cmd.Parameters.AddWithValue("@stokfisik", tabelinputso.Rows(a).Cells(5).Value)
+        Cmd.Parameters.AddWithValue("@selisih", tabelinputso.Rows(a).Cells(6).Value)
+        Cmd.Parameters.AddWithValue("@hargapokok", tabelinputso.Rows(a).Cells(7).Value)
+        Cmd.Parameters.AddWithValue("@totalselisih", tabelinputso.Rows(a).Cells(8).Value)
+        Cmd.Parameters.AddWithValue("@petugas", txtpetugasso.Text)
+        ' "INPUT" keeps the count in UpdateSinkronSO, which lists only rows not marked
+        ' SINKRON.
+        Cmd.Parameters.AddWithValue("@status", "INPUT")
+        Cmd.ExecuteNonQuery()
     End Sub
 
     Private Sub Cmddaftarso_Click(sender As Object, e As EventArgs) Handles cmddaftarso.Click
