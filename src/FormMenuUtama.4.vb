@@ -240,6 +240,14 @@ Partial Public Class FormMenuUtama
         lbldppo.Text = Val(txtdppo.Text) / Val(lblitempo.Text)
     End Sub
 
+    ' The value a cell held when the user began to edit it. A non-numeric entry puts it back, so
+    ' only that cell's edit is refused and the other lines stay.
+    Private nilaiSebelumEdit As Object
+
+    Private Sub TabelAngka_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs) Handles tabelitempo.CellBeginEdit, tabelpenerimaan.CellBeginEdit, tabelstokgudang.CellBeginEdit, tabelitemkonsinyasi.CellBeginEdit, tabelitemreturkonsinyasi.CellBeginEdit
+        nilaiSebelumEdit = CType(sender, DataGridView)(e.ColumnIndex, e.RowIndex).Value
+    End Sub
+
     ''' <summary>
     ''' Only Harga and Jumlah are editable, so only those two branches recompute a line. Writing
     ''' SubTotal fires this handler again, but SubTotal matches neither branch and only the totals
@@ -255,9 +263,7 @@ Partial Public Class FormMenuUtama
                 tabelitempo.Rows(e.RowIndex).Cells("SubTotal").Value = subtotalpo
             Else
                 MessageBox.Show("Nilai yang diinput harus angka!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                ' BuatTabelPO clears the columns, which also removes every row already in the
-                ' grid. A non-numeric edit therefore discards all entered lines.
-                BuatTabelPO()
+                tabelitempo.Rows(e.RowIndex).Cells("Harga").Value = nilaiSebelumEdit
             End If
         ElseIf e.ColumnIndex = tabelitempo.Columns("Jumlah").Index AndAlso e.RowIndex >= 0 Then
             Dim jumlahpo As Integer
@@ -267,7 +273,7 @@ Partial Public Class FormMenuUtama
                 tabelitempo.Rows(e.RowIndex).Cells("SubTotal").Value = subtotalpo
             Else
                 MessageBox.Show("Nilai yang diinput harus angka!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                BuatTabelPO()
+                tabelitempo.Rows(e.RowIndex).Cells("Jumlah").Value = nilaiSebelumEdit
             End If
         End If
         RumusSubTotalPO()

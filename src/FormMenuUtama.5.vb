@@ -135,11 +135,11 @@ Partial Public Class FormMenuUtama
     End Sub
 
     Private Sub Tabelpenerimaan_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles tabelpenerimaan.CellValueChanged
-        ' A negative RowIndex means a header cell, which has no values to compute.
-        If e.ColumnIndex = tabelpenerimaan.Columns("Diterima").Index AndAlso Not e.RowIndex < 0 Then
+        ' A negative RowIndex means a header cell, which has no values to compute. Nor has an
+        ' empty cell, as a row starts and as a refused entry puts it back.
+        If e.ColumnIndex = tabelpenerimaan.Columns("Diterima").Index AndAlso Not e.RowIndex < 0 AndAlso tabelpenerimaan.Rows(e.RowIndex).Cells("Diterima").Value IsNot Nothing Then
             Dim diterima As Integer
-            ' An empty or non-integer entry shows an error and rebuilds the columns. Clearing the
-            ' columns also drops the loaded rows, so the PO must be selected again.
+            ' An empty or non-integer entry shows an error and puts back the cell's earlier value.
             If Integer.TryParse(tabelpenerimaan.Rows(e.RowIndex).Cells("Diterima").Value.ToString(), diterima) Then
                 ' The price times quantity is computed as Long, so it may exceed 2,147,483,647.
                 Dim harga As Integer = CInt(tabelpenerimaan.Rows(e.RowIndex).Cells("Harga").Value)
@@ -147,7 +147,7 @@ Partial Public Class FormMenuUtama
                 tabelpenerimaan.Rows(e.RowIndex).Cells("SubTotal").Value = subTotal
             Else
                 MessageBox.Show("Nilai yang diinput harus angka!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                BuatTabelPenerimaan()
+                tabelpenerimaan.Rows(e.RowIndex).Cells("Diterima").Value = nilaiSebelumEdit
             End If
         End If
 

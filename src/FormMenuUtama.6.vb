@@ -159,8 +159,9 @@ Partial Public Class FormMenuUtama
 
 
     Private Sub Tabelstokgudang_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles tabelstokgudang.CellValueChanged
-        ' Memeriksa apakah perubahan terjadi pada sel "JumlahPcs"
-        If e.ColumnIndex = tabelstokgudang.Columns("JumlahPcs").Index AndAlso e.RowIndex >= 0 Then
+        ' Memeriksa apakah perubahan terjadi pada sel "JumlahPcs". An empty cell, as a row starts
+        ' and as a refused entry puts it back, has nothing to compute.
+        If e.ColumnIndex = tabelstokgudang.Columns("JumlahPcs").Index AndAlso e.RowIndex >= 0 AndAlso tabelstokgudang.Rows(e.RowIndex).Cells("JumlahPcs").Value IsNot Nothing Then
             ' Mendapatkan nilai baru dari sel "JumlahPcs"
             Dim newValue As Integer
             ' Only a whole number is accepted as pieces per unit.
@@ -185,9 +186,7 @@ Partial Public Class FormMenuUtama
             Else
                 ' Menampilkan pesan jika input bukan angka
                 MessageBox.Show("Nilai yang diinput harus angka!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                ' Rebuilding the columns also removes every loaded row, so after a non-numeric
-                ' entry the PO has to be selected again.
-                Call BuatTabelStokGudang()
+                tabelstokgudang.Rows(e.RowIndex).Cells("JumlahPcs").Value = nilaiSebelumEdit
             End If
         End If
     End Sub

@@ -68,7 +68,7 @@ Partial Public Class FormMenuUtama
                 tabelitemkonsinyasi.Rows(e.RowIndex).Cells("SubTotal").Value = subtotal
             Else
                 MessageBox.Show("Nilai yang diinput harus angka!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                BuatTabelKonsinyasi()
+                tabelitemkonsinyasi.Rows(e.RowIndex).Cells("Harga").Value = nilaiSebelumEdit
             End If
         ElseIf e.ColumnIndex = tabelitemkonsinyasi.Columns("Jumlah").Index AndAlso e.RowIndex >= 0 Then
             Dim jumlah As Integer
@@ -78,7 +78,7 @@ Partial Public Class FormMenuUtama
                 tabelitemkonsinyasi.Rows(e.RowIndex).Cells("SubTotal").Value = subtotal
             Else
                 MessageBox.Show("Nilai yang diinput harus angka!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                BuatTabelKonsinyasi()
+                tabelitemkonsinyasi.Rows(e.RowIndex).Cells("Jumlah").Value = nilaiSebelumEdit
             End If
         End If
         RumusSubTotalKonsinyasi()
@@ -458,9 +458,7 @@ Partial Public Class FormMenuUtama
                 tabelitemreturkonsinyasi.Rows(e.RowIndex).Cells("SubTotal").Value = subtotal
             Else
                 MessageBox.Show("Nilai yang diinput harus angka!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                ' Rebuilding the return table clears its columns, which also removes every row
-                ' already entered. The totals calculated below then show zero items.
-                BuatTabelReturKonsinyasi()
+                tabelitemreturkonsinyasi.Rows(e.RowIndex).Cells("Harga").Value = nilaiSebelumEdit
             End If
         ElseIf e.ColumnIndex = tabelitemreturkonsinyasi.Columns("Jumlah").Index AndAlso e.RowIndex >= 0 Then
             Dim jumlah As Integer
@@ -472,7 +470,7 @@ Partial Public Class FormMenuUtama
                 tabelitemreturkonsinyasi.Rows(e.RowIndex).Cells("SubTotal").Value = subtotal
             Else
                 MessageBox.Show("Nilai yang diinput harus angka!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                BuatTabelReturKonsinyasi()
+                tabelitemreturkonsinyasi.Rows(e.RowIndex).Cells("Jumlah").Value = nilaiSebelumEdit
             End If
         End If
         RumusSubTotalReturKonsinyasi()

@@ -24,6 +24,12 @@ Friend Module UjiBarang
         GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(kolom, baris)})
     End Sub
 
+    ''' <summary>A value typed into a grid cell: the grid's own OnCellBeginEdit raises CellBeginEdit, then the value is committed.</summary>
+    Sub KetikSel(grid As DataGridView, kolom As String, baris As Integer, nilai As String)
+        GetType(DataGridView).GetMethod("OnCellBeginEdit", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellCancelEventArgs(grid.Columns(kolom).Index, baris)})
+        grid(kolom, baris).Value = nilai
+    End Sub
+
     ''' <summary>The Delete key on a control: its own OnKeyDown raises KeyDown.</summary>
     Sub TekanDelete(kontrol As Control)
         kontrol.GetType().GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kontrol, {New KeyEventArgs(Keys.Delete)})

@@ -23,6 +23,11 @@ Public Class KonsinyasiTest
                 m.cmbsatuankonsinyasi.SelectedItem = "Pcs"
                 m.cmdinsertkonsinyasi.PerformClick()
                 Assert.Equal(10000.ToString("N0"), m.lblrupiahkonsinyasi.Text)
+                ' a count that is not a number is refused in its cell alone: the line stays
+                KetikSel(m.tabelitemkonsinyasi, "Jumlah", 0, "empat")
+                Assert.Equal("Nilai yang diinput harus angka!", PesanTerakhir())
+                Assert.Equal({"4"}, Kolom(m.tabelitemkonsinyasi, "Jumlah"))
+                Assert.Equal(10000.ToString("N0"), m.lblrupiahkonsinyasi.Text)
                 m.cmdsavekonsinyasi.PerformClick()
                 Assert.Equal("Transaksi Telah Berhasil Disimpan", PesanTerakhir())
                 Assert.Equal(nokm & " ID240004 2500 4 10000", Nilai("SELECT NoKM || ' ' || KodeItem || ' ' || Harga || ' ' || Jumlah || ' ' || SubTotal FROM Tb_KonsinyasiMasuk"))
@@ -46,6 +51,11 @@ Public Class KonsinyasiTest
                 m.txtjumlahreturkonsinyasi.Text = "3"
                 m.cmbsatuanreturkonsinyasi.SelectedItem = "Pcs"
                 m.cmdinsertreturkonsinyasi.PerformClick()
+                Assert.Equal(7500.ToString("N0"), m.lblrupiahreturkonsinyasi.Text)
+                ' a price that is not a number is refused in its cell alone: the line stays
+                KetikSel(m.tabelitemreturkonsinyasi, "Harga", 0, "2,5rb")
+                Assert.Equal("Nilai yang diinput harus angka!", PesanTerakhir())
+                Assert.Equal({"2500"}, Kolom(m.tabelitemreturkonsinyasi, "Harga"))
                 Assert.Equal(7500.ToString("N0"), m.lblrupiahreturkonsinyasi.Text)
                 m.cmdsavereturkonsinyasi.PerformClick()
                 Assert.Equal("Transaksi Telah Berhasil Disimpan", PesanTerakhir())

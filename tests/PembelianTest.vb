@@ -54,7 +54,12 @@ Public Class PembelianTest
                 Assert.Equal("10000", m.txtdppo.Text)
                 Assert.Equal("Batal PO", m.cmdsavepo.Text)
 
-                m.tabelitempo.Rows(0).Cells("Jumlah").Value = "12"
+                KetikSel(m.tabelitempo, "Jumlah", 0, "12")
+                Assert.Equal("Rp 70000", m.txtsubtotalpo.Text)
+                ' a price that is not a number is refused in its cell alone: the lines stay
+                KetikSel(m.tabelitempo, "Harga", 1, "2.500")
+                Assert.Equal("Nilai yang diinput harus angka!", PesanTerakhir())
+                Assert.Equal({"5000", "2000"}, Kolom(m.tabelitempo, "Harga"))
                 Assert.Equal("Rp 70000", m.txtsubtotalpo.Text)
                 m.txtdppo.Text = "30000"
                 m.cmdeditpo.PerformClick()
@@ -91,6 +96,11 @@ Public Class PembelianTest
                 Assert.True(bayar(18000), m.Lblrupiahreceived.Text)
                 m.cbuangmuka.Checked = True
                 Assert.Equal("10000", m.txtdpreceived.Text)
+                Assert.True(bayar(8000), m.Lblrupiahreceived.Text)
+                ' a count that is not a number is refused in its cell alone, which stays empty
+                KetikSel(m.tabelpenerimaan, "Diterima", 1, "lima")
+                Assert.Equal("Nilai yang diinput harus angka!", PesanTerakhir())
+                Assert.Equal({"4", Nothing}, m.tabelpenerimaan.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("Diterima").Value))
                 Assert.True(bayar(8000), m.Lblrupiahreceived.Text)
                 m.tabelpenerimaan.Rows(1).Cells("Diterima").Value = "5"
                 Assert.True(bayar(17000), m.Lblrupiahreceived.Text)
@@ -166,6 +176,10 @@ Public Class PembelianTest
 
                 ' 2 Dus of 12 pieces: 24 pieces in, at 100000 / 24 a piece
                 KlikItem(m.lvlistpostok, 0)
+                KetikSel(m.tabelstokgudang, "JumlahPcs", 0, "12 pcs")
+                Assert.Equal("Nilai yang diinput harus angka!", PesanTerakhir())
+                Assert.Equal(1, m.tabelstokgudang.Rows.Count)
+                Assert.Null(m.tabelstokgudang.Rows(0).Cells("JumlahPcs").Value)
                 m.tabelstokgudang.Rows(0).Cells("JumlahPcs").Value = "12"
                 Assert.Equal({"24", "4167"}, {m.tabelstokgudang.Rows(0).Cells("SubTotalPcs").Value.ToString(), m.tabelstokgudang.Rows(0).Cells("HargaBeliPcs").Value.ToString()})
                 m.cmdsavestokgudang.PerformClick()
